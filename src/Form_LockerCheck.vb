@@ -1,0 +1,120 @@
+Public Class Form_LockerCheck
+    Dim ReportCategory As Integer = 1
+    Dim PackageStatus As Integer = 2
+
+    Private Sub Change_Language() Handles MyBase.Shown
+        'change language dependent on configuration
+        Me.Text = readXMLdata("LOC_Locker_Check")
+        HeaderLabel.Text = readXMLdata("LOC_Locker_Summary")
+        TitleLabel.Text = readXMLdata("LOC_Select_Category")
+        ' Column 0 is the checkbox column, so index 1 is the name column.
+        Me.LockersGrid.Columns(1).HeaderText = readXMLdata("LOC_LockerID")
+        LockerLabel.Text = readXMLdata("LOC_Select_Locker")
+        CategoryLabel.Text = readXMLdata("LOC_For")
+        Me.CategoriesGrid.Columns(1).HeaderText = readXMLdata("LOC_Category")
+        SelectAllLockersLink.Text = readXMLdata("LOC_SelectAll")
+        SelectAllCategoriesLink.Text = readXMLdata("LOC_SelectAll")
+
+    End Sub
+
+    Private Sub DGV_Lockers_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LockersGrid.CellEndEdit
+        'selecting all the row data when checkbox clicked
+        Dim current As String
+        If e.RowIndex >= 0 Then
+            current = LockersGrid.CurrentRow.Cells(1).Value
+            LockersGrid.CurrentRow.Cells(1).Selected = True 'sys don't show unless manually select
+            LockersGrid.CurrentRow.Cells(1).Value = current
+        End If
+
+    End Sub
+
+    Private Sub DGV_Lockers_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        'when checkboxes are click
+        If LockersGrid.IsCurrentCellDirty Then
+            ' Committing while dirty puts a tick into Value at once instead of when the cell loses
+            ' focus.
+            LockersGrid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End If
+    End Sub
+
+    Private Sub BTN_Check_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckButton.Click
+        'check for locker selections, pass lists of parameters (lockers & categories) into report query function
+        Dim i, j As Integer
+        Dim x(), y() As String
+        Dim Locker_List(), Category_List() As String
+
+        For i = 0 To LockersGrid.Rows.Count - 1 Step 1
+            ' A ticked cell converts to -1, which equals True; an untouched cell holds Nothing,
+            ' which converts to 0.
+            j = LockersGrid.Rows(i).Cells(0).Value
+            If j = True Then
+                ' Sized by row index, not by tick count: ticking rows 0 and 2 gives three slots,
+                ' with slot 1 left Nothing.
+                ReDim Preserve x(i)
+                x(i) = LockersGrid.Rows(i).Cells(1).Value
+
+            End If
+        Next
+
+        For i = 0 To CategoriesGrid.Rows.Count - 1 Step 1
+            j = CategoriesGrid.Rows(i).Cells(0).Value
+            If j = True Then
+                ReDim Preserve y(i)
+                y(i) = CategoriesGrid.Rows(i).Cells(1).Value
+            End If
+        Next
+
+        ' x stays Nothing only when no row is ticked, so "-1" goes to the report as the
+        ' placeholder.
+        If x Is Nothing Then
+            x = {"-1"}
+        End If
+        If y Is Nothing Then
+            y = {"-1"}
+        End If
+
+        Locker_List = x
+        Category_List = y
+
+        Call ReportQuery(Locker_List, Category_List)
+
+    End Sub
+
+    Private Sub LBL_SelectAllLocker_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllLockersLink.LinkClicked
+        'When select all (Locker) Clicked
+        Dim i As Integer
+
+        ' The link text also holds the toggle state, so it must match the LOC_SelectAll string
+        ' exactly; Change_Language sets it when the form is shown.
+        If Me.SelectAllLockersLink.Text = readXMLdata("LOC_SelectAll") Then
+            Me.SelectAllLockersLink.Text = readXMLdata("LOC_DeselectAll")
+            For i = 0 To Me.LockersGrid.Rows.Count - 1 Step 1
+                Me.LockersGrid.Rows(i).Cells(0).Value = True
+            Next
+
+        Else
+            Me.SelectAllLockersLink.Text = readXMLdata("LOC_SelectAll")
+            For i = 0 To Me.LockersGrid.Rows.Count - 1 Step 1
+                Me.LockersGrid.Rows(i).Cells(0).Value = False
+            Next
+        End If
+    End Sub
+
+    Private Sub LBL_SelectAllCategory_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllCategoriesLink.LinkClicked
+        'When select all (Category) Clicked
+        Dim i As Integer
+
+        If Me.SelectAllCategoriesLink.Text = readXMLdata("LOC_SelectAll") Then
+            Me.SelectAllCategoriesLink.Text = readXMLdata("LOC_DeselectAll")
+            For i = 0 To Me.CategoriesGrid.Rows.Count - 1 Step 1
+                Me.CategoriesGrid.Rows(i).Cells(0).Value = True
+            Next
+
+        Else
+            Me.SelectAllCategoriesLink.Text = readXMLdata("LOC_SelectAll")
+            For i = 0 To Me.CategoriesGrid.Rows.Count - 1 Step 1
+                Me.CategoriesGrid.Rows(i).Cells(0).Value = False
+            Next
+        End If
+    End Sub
+End Class

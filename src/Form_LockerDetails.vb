@@ -1,0 +1,12 @@
+Partial Public Class Form_LockerDetails
+
+    Private lockerName As String
+    Private lockerId As Integer
+
+    Public Sub New()
+        InitializeComponent()
+        ' Must follow InitializeComponent, which creates BackButton; the form has no control box.
+        AddHandler BackButton.Click, AddressOf BackButton_Click
+    End Sub
+
+End Class

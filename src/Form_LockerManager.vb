@@ -1,0 +1,106 @@
+Imports System.IO
+Imports Ionic.Zip
+''' <summary>
+''' Each locker's Button carries its file path in Tag and its name in Text, and the locker menu's
+''' Tag must hold that Button. Rename, Delete, Import and Export are wired through Handles clauses,
+''' so they are not added here.
+''' </summary>
+Public Class Form_LockerManager
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Me.Load, AddressOf Form_LockerManager_Load
+        AddHandler LockerContextMenu.Opening, AddressOf LockerContextMenu_Opening
+        AddHandler DetailsMenuItem.Click, AddressOf DetailsMenuItem_Click
+        AddHandler AllMenuItem.Click, AddressOf AllMenuItem_Click
+        AddHandler Rs100MenuItem.Click, AddressOf Rs100MenuItem_Click
+        AddHandler Rs200MenuItem.Click, AddressOf Rs200MenuItem_Click
+        AddHandler Rs300MenuItem.Click, AddressOf Rs300MenuItem_Click
+        AddHandler Rs1500MenuItem.Click, AddressOf Rs1500MenuItem_Click
+        AddHandler Rs7500MenuItem.Click, AddressOf Rs7500MenuItem_Click
+        AddHandler Rs15000MenuItem.Click, AddressOf Rs15000MenuItem_Click
+        AddHandler Rs25000MenuItem.Click, AddressOf Rs25000MenuItem_Click
+        AddHandler Rs40000MenuItem.Click, AddressOf Rs40000MenuItem_Click
+        AddHandler CreateNewLockerMenuItem.Click, AddressOf CreateNewLockerMenuItem_Click
+    End Sub
+
+    Private Sub RenameMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RenameMenuItem.Click
+        Try
+            Dim btn As Button
+            ' The sender's parent must be the locker menu. If it is anything else, or its Tag is
+            ' not a Button, the cast throws and the Catch reports it.
+            Dim cms As ContextMenuStrip = DirectCast(DirectCast(sender, ToolStripMenuItem).GetCurrentParent(), ContextMenuStrip)
+            btn = DirectCast(cms.Tag, Button)
+            Using D As New Form_RenameLocker(btn.Text)
+                If D.ShowDialog() = DialogResult.OK Then
+                    Dim ccfilename As String
+                    Dim C40anme As String = CStr(btn.Tag)
+                    ccfilename = MyFunctions.lockersFolder & "\" & D.newLockerName & ".zlk"
+                    ' The new file is written before the old one is deleted, so a failed write
+                    ' leaves the original locker intact. An existing locker with the new name is
+                    ' overwritten without asking.
+                    My.Computer.FileSystem.WriteAllBytes(ccfilename, My.Computer.FileSystem.ReadAllBytes(C40anme), False)
+                    File.Delete(C40anme)
+                    ' Form_Main rebuilds its locker buttons so they point at the current files.
+                    My.Forms.Form_Main.RefreshLockers(New EventArgs)
+                End If
+            End Using
+        Catch EX As Exception
+            MessageBox.Show("ERROR IN RENAMING: " & EX.Message & " Please try again.", "Rename Locker", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub DeleteMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteMenuItem.Click
+        Try
+            Dim btn As Button
+            Dim cms As ContextMenuStrip = DirectCast(DirectCast(sender, ToolStripMenuItem).GetCurrentParent(), ContextMenuStrip)
+            btn = DirectCast(cms.Tag, Button)
+            If MessageBox.Show("You Are About To Permanently Delete Your Locker.Are You Sure?", "Confirm Locker Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
+                File.Delete(CStr(btn.Tag))
+                My.Forms.Form_Main.RefreshLockers(New EventArgs)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ERROR in delete: " & ex.Message & ".", "Delete Locker", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ImportLockerMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImportLockerMenuItem.Click
+        Try
+            If OpenLockerDialog.ShowDialog() = DialogResult.OK Then
+                ' The imported locker keeps its source file name, and that name decides whether it
+                ' clashes with an existing locker.
+                Dim Dstfile As String = MyFunctions.lockersFolder & "\" & Path.GetFileName(OpenLockerDialog.FileName)
+                If File.Exists(Dstfile) Then
+                    If MessageBox.Show("A locker with the same name already exists. Do you want to replace it?", "Locker already exists", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                        ' Overwrite is allowed only after the user agrees to replace.
+                        File.Copy(OpenLockerDialog.FileName, MyFunctions.lockersFolder & "\" & Path.GetFileName(OpenLockerDialog.FileName), True)
+                        My.Forms.Form_Main.RefreshLockers(New EventArgs)
+                    End If
+                Else
+                    ' Overwrite is off, so a file created after the Exists check makes Copy throw
+                    ' instead of replacing it.
+                    File.Copy(OpenLockerDialog.FileName, MyFunctions.lockersFolder & "\" & Path.GetFileName(OpenLockerDialog.FileName), False)
+                    My.Forms.Form_Main.RefreshLockers(New EventArgs)
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ERROR in import: " & ex.Message & " Please try again.", "Import Locker", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ExportLockerMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportLockerMenuItem.Click
+        Try
+            Dim btn As Button
+            Dim cms As ContextMenuStrip = DirectCast(DirectCast(sender, ToolStripMenuItem).GetCurrentParent(), ContextMenuStrip)
+            btn = DirectCast(cms.Tag, Button)
+            ' The file name is offered by default, and the dialog opens in Documents.
+            SaveLockerDialog.FileName = Path.GetFileName(CStr(btn.Tag))
+            SaveLockerDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+            If SaveLockerDialog.ShowDialog() = DialogResult.OK Then
+                My.Computer.FileSystem.WriteAllBytes(SaveLockerDialog.FileName, My.Computer.FileSystem.ReadAllBytes(CStr(btn.Tag)), False)
+                MessageBox.Show("The locker has been exported successfully.", "Export Complete", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ERROR in export: " & ex.Message & " Please try again.", "Export Locker", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+End Class

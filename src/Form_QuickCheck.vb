@@ -1,0 +1,12 @@
+Partial Public Class Form_QuickCheck
+
+    Public Sub New()
+        InitializeComponent()
+        ' Handlers attach after InitializeComponent, because the controls are Nothing until it
+        ' runs.
+        AddHandler Me.Load, AddressOf Form_QuickCheck_Load
+        AddHandler BtnCheck.Click, AddressOf BtnCheck_Click
+        AddHandler RbCustomDraws.CheckedChanged, AddressOf RbCustomDraws_CheckedChanged
+        AddHandler LblEnterSerial.LinkClicked, AddressOf LblEnterSerial_LinkClicked
+    End Sub
+End Class

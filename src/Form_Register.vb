@@ -1,0 +1,92 @@
+Public Class Form_Register
+
+    Public Sub New()
+        InitializeComponent()
+        ' Handlers are attached here, but RegisterButton.Click is wired by its Handles clause, so
+        ' adding it here too would run the click twice.
+        AddHandler Load, AddressOf Form_Register_Load
+        AddHandler Key1Box.KeyDown, AddressOf Key1Box_KeyDown
+        AddHandler Key1Box.TextChanged, AddressOf Key1Box_TextChanged
+        AddHandler Key2Box.KeyDown, AddressOf Key2Box_KeyDown
+        AddHandler Key2Box.TextChanged, AddressOf Key2Box_TextChanged
+        AddHandler Key3Box.KeyDown, AddressOf Key3Box_KeyDown
+        AddHandler Key3Box.TextChanged, AddressOf Key3Box_TextChanged
+        AddHandler Key4Box.KeyDown, AddressOf Key4Box_KeyDown
+        AddHandler Key4Box.TextChanged, AddressOf Key4Box_TextChanged
+        AddHandler Key5Box.KeyDown, AddressOf Key5Box_KeyDown
+        AddHandler Key5Box.TextChanged, AddressOf Key5Box_TextChanged
+        AddHandler CancelButton.Click, AddressOf CancelButton_Click
+        AddHandler NameBox.KeyPress, AddressOf NameBox_KeyPress
+        AddHandler MobileBox.KeyPress, AddressOf MobileBox_KeyPress
+        AddHandler EmailBox.KeyPress, AddressOf EmailBox_KeyPress
+        AddHandler BackgroundWorker.DoWork, AddressOf BackgroundWorker_DoWork
+        AddHandler BackgroundWorker.RunWorkerCompleted, AddressOf BackgroundWorker_RunWorkerCompleted
+        AddHandler Key6Box.KeyDown, AddressOf Key6Box_KeyDown
+    End Sub
+
+#Region "Main"
+
+    ''' <summary>
+    ''' True only when all six key boxes hold five characters each. With MaxLength 5, this means
+    ''' every box is full. The characters themselves are not checked.
+    ''' </summary>
+    Public Function isValidRegistrationKey() As Boolean
+        If Key1Box.Text.Length = 5 Then
+            If Key2Box.Text.Length = 5 Then
+                If Key3Box.Text.Length = 5 Then
+                    If Key4Box.Text.Length = 5 Then
+                        If Key5Box.Text.Length = 5 Then
+                            If Key6Box.Text.Length = 5 Then
+                                Return True
+                            Else
+                                Return False
+                            End If
+                        Else
+                            Return False
+                        End If
+                    Else
+                        Return False
+                    End If
+                Else
+                    Return False
+                End If
+            Else
+                Return False
+            End If
+        Else
+            Return False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Checks run in order and only the first failing one is reported.
+    ''' </summary>
+    Private Sub RegisterButton_Click(sender As Object, e As EventArgs) Handles RegisterButton.Click
+        If NameBox.Text.Length < 4 Then
+            Dim result As DialogResult = MessageBox.Show("Please enter your name.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        ElseIf MobileBox.Text.Length < 4 Or (Mid(MobileBox.Text, 1, 1) = "0") = False Then
+            ' Also reached when the number does not start with "0". Mid returns "" for an empty
+            ' box, so the non-short-circuit Or cannot throw.
+            Dim result As DialogResult = MessageBox.Show("Please enter a valid mobile number.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        ElseIf Not Form_Email_Edit.IsValidEmail(EmailBox.Text) Then
+            Dim result As DialogResult = MessageBox.Show("Please enter a valid e-mail address.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        ElseIf Not isValidRegistrationKey() Then
+            Dim result As DialogResult = MessageBox.Show("Please enter a valid activation key.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        Else
+            PictureBox.Visible = True
+            StatusLabel.Visible = True
+            ' Disabled before RunWorkerAsync, which throws while the worker is busy, so a second
+            ' click cannot restart it.
+            RegisterButton.Enabled = False
+            BackgroundWorker.RunWorkerAsync()
+
+        End If
+    End Sub
+
+#End Region
+
+End Class
