@@ -89,4 +89,42 @@ Public Class Form_AddNumbers
     End Sub
 #End Region
 
+    Private Sub Form_AddNumbers_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Text = "Add numbers"
+        Me.ActiveControl = TbFrom
+    End Sub
+
+    ''' <summary>Lets only digits and control keys (such as Backspace) through.</summary>
+    Private Sub Numbers_OnlyKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        e.Handled = Not (Char.IsDigit(e.KeyChar) OrElse Char.IsControl(e.KeyChar))
+    End Sub
+
+    ''' <summary>
+    ''' The bond numbers the entries stand for: a "From-To ," entry is every number of the range
+    ''' (one number when only one end is given), and a "number (From-To) ," entry is its number.
+    ''' </summary>
+    Friend Function BondNumbers() As List(Of String)
+        Dim numbers As New List(Of String)
+        For Each entry As String In userEnteredbondArray
+            entry = entry.Trim().TrimEnd(","c).Trim()
+            If entry.Contains("(") Then
+                numbers.Add(entry.Substring(0, entry.IndexOf("(")).Trim())
+            Else
+                Dim ends() As String = entry.Split("-"c)
+                Dim first, last As Long
+                Dim hasFirst As Boolean = Long.TryParse(ends(0), first)
+                Dim hasLast As Boolean = Long.TryParse(ends(1), last)
+                If hasFirst And Not hasLast Then last = first
+                If hasLast And Not hasFirst Then first = last
+                If hasFirst Or hasLast Then
+                    Dim width As Integer = If(hasFirst, ends(0), ends(1)).Length
+                    For number As Long = first To last
+                        numbers.Add(number.ToString().PadLeft(width, "0"c))
+                    Next
+                End If
+            End If
+        Next
+        Return numbers.Where(Function(n) n <> "").ToList()
+    End Function
+
 End Class

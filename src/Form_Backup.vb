@@ -36,4 +36,19 @@ Public Class Form_Backup
         End Try
     End Sub
 
+    Private Sub Form_Backup_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub CB_Lockers_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub BTN_Backup_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub BTN_Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub BW_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
 End Class

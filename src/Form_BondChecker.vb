@@ -6,7 +6,7 @@ Public Class Form_BondChecker
     Private DrawList As List(Of Integer)
     Private ReportRows As New List(Of ResultRow)
 
-    Public Sub New(category As Integer, userNumbers As String)
+    Public Sub New(category As Integer, userNumbers As String, Optional lockers As List(Of String) = Nothing)
 
         ' This call is required by the designer.
         InitializeComponent()
@@ -14,6 +14,7 @@ Public Class Form_BondChecker
         ' Add any initialization after the InitializeComponent() call.
         CategoryId = category
         WinningNumbers = userNumbers
+        LockerList = lockers
         Debug = False
         AddHandler Worker.DoWork, AddressOf Worker_DoWork
         AddHandler Worker.RunWorkerCompleted, AddressOf Worker_RunWorkerCompleted
@@ -38,6 +39,24 @@ Public Class Form_BondChecker
             e.Result = ex.Message
         End Try
 
+    End Sub
+
+    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub Worker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub GenerateReportButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub ReportWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
     End Sub
 
 End Class

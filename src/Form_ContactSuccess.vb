@@ -8,4 +8,7 @@ Partial Public Class Form_ContactSuccess
         AddHandler OkButton.Click, AddressOf OkButton_Click
     End Sub
 
+    Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
 End Class

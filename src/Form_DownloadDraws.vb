@@ -16,7 +16,33 @@ Partial Public Class Form_DownloadDraws
 
     End Sub
 
-    Private Sub DrawWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles DrawWorker.DoWork
+    Private Sub Form_DownloadDraws_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DrawWorker.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>Shows the count of new draws; the worker calls it, so it moves to the label's thread.</summary>
+    Private Sub RefreshNewDrawCount()
+        If NewDrawCountLabel.InvokeRequired Then
+            NewDrawCountLabel.Invoke(New Action(AddressOf RefreshNewDrawCount))
+        Else
+            NewDrawCountLabel.Text = CStr(NewDrawCount) & " new draws"
+        End If
+    End Sub
+
+    Private Sub DrawWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles DrawWorker.ProgressChanged
+        DownloadProgress.Value = e.ProgressPercentage
+    End Sub
+
+    Private Sub DrawWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DrawWorker.RunWorkerCompleted
+        If e.Result.Equals(1) Then
+            MessageBox.Show(CStr(NewDrawCount) & " new draws downloaded.", "Update draws", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("Error", "Update draws", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+        Me.Close()
+    End Sub
+
+    Friend Sub DrawWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles DrawWorker.DoWork
 
         Try
             Dim progress As Integer = 0
@@ -41,7 +67,7 @@ Partial Public Class Form_DownloadDraws
                 Next
 
                 'ask for the draws that are not already downloaded
-                Dim s1 As String = "https://draws.example/scratchoffs.aspx?id=" & CStr(locker) & "&lastknowndraws=" & draws
+                Dim s1 As String = My.Settings.ServerUrl & "/scratchoffs.aspx?id=" & CStr(locker) & "&lastknowndraws=" & draws
                 Dim t As String = MyFunctions.cGetHTML(s1)
                 t = WebUtility.HtmlDecode(t)
 

@@ -8,4 +8,14 @@ Partial Public Class Form_DrawsDetails
         AddHandler BackButton.Click, AddressOf BackButton_Click
         AddHandler DrawsGrid.CellMouseDoubleClick, AddressOf DrawsGrid_CellMouseDoubleClick
     End Sub
+
+    Private Sub Form_DrawsDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub DrawsGrid_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    End Sub
+
 End Class

@@ -15,4 +15,25 @@ Partial Public Class Form_ImportFromOldVersion
         AddHandler BW_Login.DoWork, AddressOf BW_Login_DoWork
     End Sub
 
+    Private Sub Form_ImportFromOldVersion_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub BTN_Login_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    End Sub
+
+    Private Sub TB_Passoword_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    End Sub
+
+    Private Sub TB_Mobile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    End Sub
+
+    Private Sub BW_Login_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub BW_Login_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
 End Class

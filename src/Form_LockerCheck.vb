@@ -2,6 +2,39 @@ Public Class Form_LockerCheck
     Dim ReportCategory As Integer = 1
     Dim PackageStatus As Integer = 2
 
+    Private Sub Form_LockerCheck_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each lockerName As String In MyFunctions.LockerNames()
+            LockersGrid.Rows.Add(False, lockerName)
+        Next
+        For Each tier As Integer In MyFunctions.Tiers
+            CategoriesGrid.Rows.Add(False, CStr(tier))
+        Next
+        AddHandler LockersGrid.CurrentCellDirtyStateChanged, AddressOf DGV_Lockers_CurrentCellDirtyStateChanged
+    End Sub
+
+    ''' <summary>The text for key in the language file shipped beside the program.</summary>
+    Private Function readXMLdata(ByVal key As String) As String
+        Dim file As String = IO.Path.GetDirectoryName(GetType(Form_LockerCheck).Assembly.Location) & "\Language.xml"
+        Return XDocument.Load(file).Root.Element(key).Value
+    End Function
+
+    ''' <summary>
+    ''' Opens Form_BondChecker for each ticked category (its tier) with the ticked lockers. "-1" stands
+    ''' for nothing ticked; rows left unticked are Nothing in the lists.
+    ''' </summary>
+    Private Sub ReportQuery(ByVal lockers() As String, ByVal categories() As String)
+        If lockers(0) = "-1" OrElse categories(0) = "-1" Then
+            MessageBox.Show(readXMLdata("LOC_Nothing_Selected"), readXMLdata("LOC_Locker_Check"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
+        End If
+        Dim lockerList As List(Of String) = lockers.Where(Function(l) l IsNot Nothing).ToList()
+        For Each tier As String In categories.Where(Function(c) c IsNot Nothing)
+            Using checker As New Form_BondChecker(Array.IndexOf(MyFunctions.Tiers, CInt(tier)) + 1, "", lockerList)
+                checker.ShowDialog()
+            End Using
+        Next
+    End Sub
+
     Private Sub Change_Language() Handles MyBase.Shown
         'change language dependent on configuration
         Me.Text = readXMLdata("LOC_Locker_Check")

@@ -9,4 +9,7 @@ Partial Public Class Form_LockerDetails
         AddHandler BackButton.Click, AddressOf BackButton_Click
     End Sub
 
+    Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
 End Class

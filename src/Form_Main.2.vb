@@ -70,6 +70,14 @@ Partial Public Class Form_Main
         Me.Separator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoftwareUpdateTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.BTN_QuickCheck = New System.Windows.Forms.ToolStripButton()
+        Me.BTN_LockerCheck = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
+        Me.LockersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreateNewLockerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LockerOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImportBondsFromOldVersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMain.SuspendLayout()
         Me.MenuStrip.SuspendLayout()
         Me.ContextMenuStrip.SuspendLayout()
@@ -80,7 +88,7 @@ Partial Public Class Form_Main
         Me.ToolStripMain.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ToolStripMain.Font = New System.Drawing.Font("Arial Unicode MS", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStripMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator3, Me.ToolStripLabelVersionFiles, Me.ToolStripSeparator4, Me.ToolStripButtonSortYes, Me.ToolStripButtonSortMaybe, Me.ToolStripSeparator6, Me.ToolStripButtonSortNo})
+        Me.ToolStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BTN_QuickCheck, Me.BTN_LockerCheck, Me.ToolStripButton3, Me.ToolStripSeparator3, Me.ToolStripLabelVersionFiles, Me.ToolStripSeparator4, Me.ToolStripButtonSortYes, Me.ToolStripButtonSortMaybe, Me.ToolStripSeparator6, Me.ToolStripButtonSortNo})
         Me.ToolStripMain.Location = New System.Drawing.Point(0, 0)
         Me.ToolStripMain.Name = "ToolStripMain"
         Me.ToolStripMain.Size = New System.Drawing.Size(948, 67)
@@ -143,9 +151,35 @@ Partial Public Class Form_Main
         Me.ToolStripButtonSortNo.Text = "Sort No"
         Me.ToolStripButtonSortNo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
+        'BTN_QuickCheck, BTN_LockerCheck, ToolStripButton3
+        '
+        Me.BTN_QuickCheck.Name = "BTN_QuickCheck"
+        Me.BTN_QuickCheck.Text = "Quick check"
+        Me.BTN_LockerCheck.Name = "BTN_LockerCheck"
+        Me.BTN_LockerCheck.Text = "Locker check"
+        Me.ToolStripButton3.Name = "ToolStripButton3"
+        Me.ToolStripButton3.Text = "Schedule"
+        '
+        'LockersToolStripMenuItem
+        '
+        Me.LockersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateNewLockerToolStripMenuItem, Me.LockerOptionsToolStripMenuItem})
+        Me.LockersToolStripMenuItem.Name = "LockersToolStripMenuItem"
+        Me.LockersToolStripMenuItem.Text = "Lockers"
+        Me.CreateNewLockerToolStripMenuItem.Name = "CreateNewLockerToolStripMenuItem"
+        Me.CreateNewLockerToolStripMenuItem.Text = "Create new locker"
+        Me.LockerOptionsToolStripMenuItem.Name = "LockerOptionsToolStripMenuItem"
+        Me.LockerOptionsToolStripMenuItem.Text = "Locker options"
+        '
+        'RestoreToolStripMenuItem, ImportBondsFromOldVersionToolStripMenuItem
+        '
+        Me.RestoreToolStripMenuItem.Name = "RestoreToolStripMenuItem"
+        Me.RestoreToolStripMenuItem.Text = "Restore"
+        Me.ImportBondsFromOldVersionToolStripMenuItem.Name = "ImportBondsFromOldVersionToolStripMenuItem"
+        Me.ImportBondsFromOldVersionToolStripMenuItem.Text = "Import bonds from old version"
+        '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.DrawsToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.ViewToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ShareToolStripMenuItem, Me.RegisteredToolStripMenuItem, Me.NewVersionMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.LockersToolStripMenuItem, Me.DrawsToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.ViewToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ShareToolStripMenuItem, Me.RegisteredToolStripMenuItem, Me.NewVersionMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(948, 66)
@@ -154,7 +188,7 @@ Partial Public Class Form_Main
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideToolStripMenuItem, Me.ToolStripSeparator1, Me.FileExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestoreToolStripMenuItem, Me.ImportBondsFromOldVersionToolStripMenuItem, Me.HideToolStripMenuItem, Me.ToolStripSeparator1, Me.FileExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 62)
         Me.FileToolStripMenuItem.Text = "File"

@@ -15,7 +15,7 @@ Partial Public Class Form_Main
         If Err = "trialPeriod" Then
             If MessageBox.Show("You are running a trial period. There are currently " & Registration.trialDays & " days remaining." + vbNewLine + vbNewLine + _
                             "Would you like to reiststration the software now?", "Freetrial period info", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                Form_registration.ShowDialog()
+                Form_Register.ShowDialog()
             End If
         End If
 
@@ -23,6 +23,133 @@ Partial Public Class Form_Main
         ' ShowDialog blocks until then.
         SoftwareUpdateWorker.RunWorkerAsync()
     End Sub
+
+#Region " Start, pages and dialogs "
+    Private Sub Form_Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MyFunctions.CreateFolders()
+        initializeSettings()
+        RefreshLockers(e)
+        StartupWorker.RunWorkerAsync()
+    End Sub
+
+    Private Sub StartupWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles StartupWorker.DoWork
+        e.Result = Registration.CheckTrial()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a page inside PanelMain in place of the one shown before. The old page is disposed
+    ''' only after the event that replaced it has finished, since that event may be one of its own.
+    ''' </summary>
+    Friend Sub ShowPage(ByVal page As Form)
+        For Each old As Control In PanelMain.Controls.Cast(Of Control).ToArray()
+            PanelMain.Controls.Remove(old)
+            If IsHandleCreated Then BeginInvoke(New Action(AddressOf old.Dispose)) Else old.Dispose()
+        Next
+        page.TopLevel = False
+        page.Dock = DockStyle.Fill
+        PanelMain.Controls.Add(page)
+        page.Show()
+    End Sub
+
+    ''' <summary>Shows the home page, the locker manager, with the lockers as they are now.</summary>
+    Public Sub RefreshLockers(ByVal e As EventArgs)
+        ShowPage(New Form_LockerManager)
+    End Sub
+
+    Private Sub ShowDialogOf(ByVal dialog As Form)
+        Using dialog
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub BTN_QuickCheck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_QuickCheck.Click
+        ShowPage(New Form_QuickCheck)
+    End Sub
+
+    Private Sub BTN_LockerCheck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_LockerCheck.Click
+        ShowPage(New Form_LockerCheck)
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        ShowPage(New Form_Schedule)
+    End Sub
+
+    Private Sub ImportBondsFromOldVersionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportBondsFromOldVersionToolStripMenuItem.Click
+        ShowPage(New Form_ImportFromOldVersion)
+    End Sub
+
+    Private Sub LockerOptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LockerOptionsToolStripMenuItem.Click
+        RefreshLockers(e)
+    End Sub
+
+    Private Sub CreateNewLockerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CreateNewLockerToolStripMenuItem.Click
+        Form_NewLocker.CreateLocker()
+    End Sub
+
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+        ShowDialogOf(New Form_Restore)
+    End Sub
+
+    Private Sub UpdateDrawsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdateDrawsToolStripMenuItem.Click
+        ShowDialogOf(New Form_DownloadDraws)
+    End Sub
+
+    Private Sub ShowDrawsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowDrawsToolStripMenuItem.Click
+        ShowDialogOf(New Form_DrawsDetails)
+    End Sub
+
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+        ShowDialogOf(New Form_Settings)
+    End Sub
+
+    Private Sub ExportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportToolStripMenuItem.Click
+        ShowDialogOf(New Form_Backup)
+    End Sub
+
+    Private Sub RegisterToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click
+        ShowDialogOf(New Form_Register)
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MessageBox.Show(My.Application.Info.ProductName & " " & My.Application.Info.Version.ToString(), "About", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+#End Region
+
+#Region " Settings and window "
+    ''' <summary>Puts the saved settings into effect in the running window.</summary>
+    Public Sub initializeSettings()
+        DrawUpdaterTimer.Enabled = My.Settings.Auto_Grab_Updates
+    End Sub
+
+    ''' <summary>Adds the program to the user's Run key when it loads on start, else removes it.</summary>
+    Public Sub manageStartupKey()
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+            If My.Settings.Load_On_Startup Then
+                key.SetValue("Ixtazo", """" & Application.ExecutablePath & """")
+            Else
+                key.DeleteValue("Ixtazo", False)
+            End If
+        End Using
+    End Sub
+
+    Private Sub HideToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HideToolStripMenuItem.Click
+        Me.Hide()
+    End Sub
+
+    Private Sub Form_Main_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If My.Settings.MinimizeToTray AndAlso Me.WindowState = FormWindowState.Minimized Then Me.Hide()
+    End Sub
+
+    Private Sub ShowMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowMenuItem.Click, TrayIcon.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
+    Private Sub ExitMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click, FileExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+#End Region
 
 #Region " Auto draw updates "
     ''' <summary>
@@ -32,7 +159,7 @@ Partial Public Class Form_Main
     Private Sub ProcessDrawUpdates(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles DrawUpdaterWorker.DoWork
         Try
             trace_method()
-            Dim lastDraw As Integer = convertToNumber(Dirf.dirf(DIR_language).get(DIR_history) & Dirf.dirf(DIR_language).get(FILE_lastdraw))
+            Dim lastDraw As Integer = convertToNumber(Dirf.dirf(DIR_language).get(DIR_history, FILE_lastdraw))
             Dim newLastDraw As String = Ps.ps(PS_gameTile).getLastDraw()
             ' An empty string means no draw number was obtained, so the stored history is left
             ' untouched.

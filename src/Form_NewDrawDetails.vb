@@ -10,4 +10,7 @@ Partial Public Class Form_NewDrawDetails
     End Sub
 #End Region
 
+    Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
 End Class

@@ -47,4 +47,50 @@ Public Class Form_NewLocker
         End If
     End Sub
 
+    Private Sub Form_NewLocker_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Text = "Create new locker"
+        Me.ActiveControl = TB_LockerName
+    End Sub
+
+    Private Sub BTN_Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.DialogResult = DialogResult.Cancel
+    End Sub
+
+    ''' <summary>The clicked tier is chosen: its Tag holds its category, the other tiers' Tags are cleared.</summary>
+    Private Sub Tier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_100.Click, BTN_200.Click, BTN_750.Click, BTN_1500.Click, BTN_7500.Click, BTN_15000.Click, BTN_25000.Click, BTN_40000.Click
+        For Each tier As Button In {BTN_100, BTN_200, BTN_750, BTN_1500, BTN_7500, BTN_15000, BTN_25000, BTN_40000}
+            tier.Tag = If(tier Is sender, CStr(Array.IndexOf(MyFunctions.Tiers, CInt(tier.Text)) + 1), "")
+            tier.BackColor = If(tier Is sender, Color.LightSkyBlue, SystemColors.Control)
+        Next
+    End Sub
+
+    ''' <summary>The chosen tier's category, or 0 when none was chosen.</summary>
+    Friend Function Category() As Integer
+        For Each ctl As Control In Me.Controls
+            If TypeOf ctl Is Button AndAlso CStr(ctl.Tag) <> "" Then Return CInt(ctl.Tag)
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>Writes the locker named in this dialog, holding the numbers in the chosen tier; nothing when there are none.</summary>
+    Friend Function WriteLocker(ByVal numbers As List(Of String)) As Boolean
+        If numbers.Count = 0 Then Return False
+        IO.File.WriteAllLines(MyFunctions.lockersFolder & "\" & TB_LockerName.Text & ".zlk", numbers.Select(Function(n) n & "," & CStr(Category())))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Create new locker: this dialog for the name and tier, then Form_AddNumbers for the bonds,
+    ''' which become the new locker; the lockers then refresh.
+    ''' </summary>
+    Public Shared Sub CreateLocker()
+        Using dialog As New Form_NewLocker
+            If dialog.ShowDialog() = DialogResult.Cancel Then Return
+            Using numbers As New Form_AddNumbers
+                numbers.ShowDialog()
+                If dialog.WriteLocker(numbers.BondNumbers()) Then My.Forms.Form_Main.RefreshLockers(New EventArgs)
+            End Using
+        End Using
+    End Sub
+
 End Class

@@ -13,4 +13,13 @@ Partial Public Class Form_Notification
 
     End Sub
 
+    Private Sub Form_Notification_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
 End Class

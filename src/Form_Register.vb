@@ -89,4 +89,58 @@ Public Class Form_Register
 
 #End Region
 
+    Private Sub Form_Register_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Key1Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key2Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key3Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key4Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key5Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key6Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+    Private Sub Key1Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Key2Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Key3Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Key4Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub Key5Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub NameBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    End Sub
+
+    Private Sub MobileBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    End Sub
+
+    Private Sub EmailBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
 End Class

@@ -20,4 +20,23 @@ Partial Public Class Form_Restore
         AddHandler Me.RestoreWorker.DoWork, AddressOf RestoreWorker_DoWork
         AddHandler Me.RestoreWorker.RunWorkerCompleted, AddressOf RestoreWorker_RunWorkerCompleted
     End Sub
+
+    Private Sub Form_Restore_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub RestoreButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub RestoreWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub RestoreWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub RestoreWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
 End Class

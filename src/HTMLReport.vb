@@ -4,6 +4,21 @@ Public Class HTMLReport
     Private rows As List(Of ResultRow)
     Private outputPath As String
 
+    Public Sub New(rows As List(Of ResultRow), outputPath As String)
+        Me.rows = rows
+        Me.outputPath = outputPath
+    End Sub
+
+    ''' <summary>
+    ''' Writes the report to outputPath; when the export fails, its error message is thrown.
+    ''' </summary>
+    Public Sub CreateReport()
+        Dim errorMessage As String = ""
+        If Not ExportToHtml(errorMessage) Then
+            Throw New Exception(errorMessage)
+        End If
+    End Sub
+
     ' Export data to HTML file
     Private Function ExportToHtml(Optional ByRef errorMessage As String = "") As Boolean
         Dim result As Boolean
