@@ -28,6 +28,17 @@ Namespace My
             Next
         End Sub
 
+        ''' <summary>
+        ''' Mono saves a property that still holds its default as an empty value, so every property
+        ''' is set to its own value before saving, to keep it.
+        ''' </summary>
+        Public Overrides Sub Save()
+            For Each p As Global.System.Configuration.SettingsProperty In Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
         Public Property Load_On_Startup() As Boolean
             Get
@@ -108,14 +119,11 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://draws.example")> _
-        Public Property ServerUrl() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://draws.example")> _
+        Public ReadOnly Property ServerUrl() As String
             Get
                 Return CType(Me("ServerUrl"), String)
             End Get
-            Set(value As String)
-                Me("ServerUrl") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
