@@ -151,6 +151,38 @@ Partial Public Class Form_Main
     End Sub
 #End Region
 
+#Region " Draws "
+    ''' <summary>Clears the downloaded draws and the last-draw marker, then downloads them all again.</summary>
+    Private Sub RedownloadDrawDatabaseMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RedownloadDrawDatabaseMenuItem.Click
+        SetRedownloadingDatabase(True)
+        For Each drawFile As String In IO.Directory.GetFiles(MyFunctions.drawsFolder, "*.txt", IO.SearchOption.AllDirectories)
+            IO.File.Delete(drawFile)
+        Next
+        Dirf.dirf(DIR_language).set(DIR_history, FILE_lastdraw, "")
+        ShowDialogOf(New Form_DownloadDraws)
+        SetRedownloadingDatabase(False)
+    End Sub
+
+    Private Sub SetRedownloadingDatabase(ByVal value As Boolean)
+        isRedownloadingDatabase = value
+        My.MySettings.Default("is-redownloading-database") = value
+    End Sub
+
+    Private Sub DrawUpdaterTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DrawUpdaterTimer.Tick
+        If Not DrawUpdaterWorker.IsBusy AndAlso Not isRedownloadingDatabase Then DrawUpdaterWorker.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>Tells of the new draws that ProcessDrawUpdates brought, when the settings ask for it.</summary>
+    Private Sub DrawUpdaterWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DrawUpdaterWorker.RunWorkerCompleted
+        Dim newDraws As List(Of Draw) = TryCast(e.Result, List(Of Draw))
+        If newDraws Is Nothing OrElse newDraws.Count = 0 OrElse Not (My.Settings.ShowNotifications AndAlso My.Settings.ShowNewDrawNotification) Then Return
+        Dim notification As New Form_Notification
+        notification.TitleLabel.Text = "New draws"
+        notification.MessageTextBox.Text = CStr(newDraws.Count) & " new draws:" & vbLf & String.Join(vbLf, newDraws.Select(Function(d) "Draw " & CStr(d.Number) & ", Rs " & CStr(MyFunctions.Tiers(d.Category - 1)) & ", " & d.DrawDate.ToString("yyyy-MM-dd")))
+        notification.Show()
+    End Sub
+#End Region
+
 #Region " Auto draw updates "
     ''' <summary>
     ''' Runs on the worker thread. The result is the new draws, or Nothing when nothing was stored

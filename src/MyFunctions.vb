@@ -32,6 +32,14 @@ Public Module MyFunctions
         Return File.ReadAllLines(lockersFolder & "\" & lockerName & ".zlk").Where(Function(l) l.Trim() <> "").Select(Function(l) l.Trim().Split(","c)).ToList()
     End Function
 
+    ''' <summary>The name of the locker that holds the bond number in the category, or "" when none does.</summary>
+    Public Function LockerHolding(number As String, category As Integer) As String
+        For Each lockerName As String In LockerNames()
+            If ReadBonds(lockerName).Any(Function(bond) bond(0) = number AndAlso bond(1) = CStr(category)) Then Return lockerName
+        Next
+        Return ""
+    End Function
+
     ''' <summary>The page at url as text, or Nothing when it can't be had.</summary>
     Public Function cGetHTML(url As String) As String
         Try

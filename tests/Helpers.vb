@@ -10,8 +10,15 @@ Public Module Helpers
         End Get
     End Property
 
-    ''' <summary>Empties the program's data folder and creates its folders again.</summary>
+    ''' <summary>The data folder of the server stand-in that tests/run started.</summary>
+    Public ReadOnly StandInData As String = Environment.GetEnvironmentVariable("IXTAZO_STANDIN_DATA")
+
+    ''' <summary>
+    ''' Empties the program's data folder, creates its folders again and points the program at the
+    ''' server stand-in.
+    ''' </summary>
     Public Sub CleanData()
+        Settings("ServerUrl") = Environment.GetEnvironmentVariable("IXTAZO_SERVER")
         If IO.Directory.Exists(MyFunctions.rootFolder) Then IO.Directory.Delete(MyFunctions.rootFolder, True)
         MyFunctions.CreateFolders()
     End Sub
@@ -35,16 +42,18 @@ Public Module Helpers
         End While
     End Sub
 
-    ''' <summary>Runs action and closes every modal dialog it opens; returns each one's type and title.</summary>
-    Public Function Dismissing(action As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs action and closes every modal dialog it opens, but those of the kept types, which close
+    ''' themselves; returns each dialog's type and title.
+    ''' </summary>
+    Public Function Dismissing(action As Action, ParamArray kept() As Type) As List(Of String)
         Dim seen As New List(Of String)
+        Dim recorded As New HashSet(Of Form)
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
-                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                           If dialog.Modal Then
-                                               seen.Add(dialog.GetType().Name & ": " & dialog.Text)
-                                               dialog.Close()
-                                           End If
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
+                                           If recorded.Add(dialog) Then seen.Add(dialog.GetType().Name & ": " & dialog.Text)
+                                           If Not kept.Contains(dialog.GetType()) Then dialog.Close()
                                        Next
                                    End Sub
             timer.Start()
