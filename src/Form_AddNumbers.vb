@@ -100,31 +100,31 @@ Public Class Form_AddNumbers
     End Sub
 
     ''' <summary>
-    ''' The bond numbers the entries stand for: a "From-To ," entry is every number of the range
-    ''' (one number when only one end is given), and a "number (From-To) ," entry is its number.
+    ''' The bond numbers the entries stand for: the number an entry starts with, if any, and every
+    ''' number of its From-To range (one number when only one end is given), each once.
     ''' </summary>
     Friend Function BondNumbers() As List(Of String)
         Dim numbers As New List(Of String)
         For Each entry As String In userEnteredbondArray
-            entry = entry.Trim().TrimEnd(","c).Trim()
-            If entry.Contains("(") Then
-                numbers.Add(entry.Substring(0, entry.IndexOf("(")).Trim())
-            Else
-                Dim ends() As String = entry.Split("-"c)
-                Dim first, last As Long
-                Dim hasFirst As Boolean = Long.TryParse(ends(0), first)
-                Dim hasLast As Boolean = Long.TryParse(ends(1), last)
-                If hasFirst And Not hasLast Then last = first
-                If hasLast And Not hasFirst Then first = last
-                If hasFirst Or hasLast Then
-                    Dim width As Integer = If(hasFirst, ends(0), ends(1)).Length
-                    For number As Long = first To last
-                        numbers.Add(number.ToString().PadLeft(width, "0"c))
-                    Next
-                End If
+            Dim range As String = entry.Trim().TrimEnd(","c).Trim()
+            If range.Contains("(") Then
+                numbers.Add(range.Substring(0, range.IndexOf("(")).Trim())
+                range = range.Substring(range.IndexOf("(") + 1).TrimEnd(")"c)
+            End If
+            Dim ends() As String = range.Split("-"c)
+            Dim first, last As Long
+            Dim hasFirst As Boolean = Long.TryParse(ends(0), first)
+            Dim hasLast As Boolean = ends.Length > 1 AndAlso Long.TryParse(ends(1), last)
+            If hasFirst And Not hasLast Then last = first
+            If hasLast And Not hasFirst Then first = last
+            If hasFirst Or hasLast Then
+                Dim width As Integer = If(hasFirst, ends(0), ends(1)).Trim().Length
+                For number As Long = first To last
+                    numbers.Add(number.ToString().PadLeft(width, "0"c))
+                Next
             End If
         Next
-        Return numbers.Where(Function(n) n <> "").ToList()
+        Return numbers.Where(Function(n) n <> "").Distinct().ToList()
     End Function
 
 End Class

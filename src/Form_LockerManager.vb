@@ -104,43 +104,77 @@ Public Class Form_LockerManager
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Lists each locker in a row: its tiers under Type and, under Name, a button carrying its file
+    ''' and the locker menu.
+    ''' </summary>
     Private Sub Form_LockerManager_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim top As Integer = TitleLabel.Bottom + 6
+        For Each lockerName As String In MyFunctions.LockerNames()
+            Dim tiers As IEnumerable(Of String) = MyFunctions.ReadBonds(lockerName).Select(Function(bond) "Rs " & CStr(MyFunctions.TierOf(CInt(bond(1))))).Distinct()
+            Controls.Add(New Label With {.Text = String.Join(", ", tiers), .Location = New Point(TitleLabel.Left, top + 5), .AutoSize = True})
+            Controls.Add(New Button With {.Text = lockerName, .Tag = MyFunctions.lockersFolder & "\" & lockerName & ".zlk", .Location = New Point(HeaderLabel.Left, top), .Width = 150, .ContextMenuStrip = LockerContextMenu})
+            top += 30
+        Next
+        FooterLabel.Top = Math.Max(FooterLabel.Top, top + 10)
+        AutoScroll = True
     End Sub
 
     Private Sub LockerContextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        LockerContextMenu.Tag = LockerContextMenu.SourceControl
     End Sub
 
     Private Sub DetailsMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Using details As New Form_LockerDetails(DirectCast(LockerContextMenu.Tag, Button).Text)
+            details.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>Checks the locker the menu was opened on, in one category (0: all of them).</summary>
+    Private Sub CheckLocker(ByVal category As Integer)
+        Using checker As New Form_BondChecker(category, "", New List(Of String) From {DirectCast(LockerContextMenu.Tag, Button).Text})
+            checker.ShowDialog()
+        End Using
     End Sub
 
     Private Sub AllMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(0)
     End Sub
 
     Private Sub Rs100MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(1)
     End Sub
 
     Private Sub Rs200MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(2)
     End Sub
 
     Private Sub Rs300MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(3)
     End Sub
 
     Private Sub Rs1500MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(4)
     End Sub
 
     Private Sub Rs7500MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(5)
     End Sub
 
     Private Sub Rs15000MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(6)
     End Sub
 
     Private Sub Rs25000MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(7)
     End Sub
 
     Private Sub Rs40000MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckLocker(8)
     End Sub
 
     Private Sub CreateNewLockerMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Form_NewLocker.CreateLocker()
     End Sub
 
 End Class

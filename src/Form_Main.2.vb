@@ -421,9 +421,9 @@ Partial Public Class Form_Main
         Me.PanelMain.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PanelMain.Location = New System.Drawing.Point(0, 0)
+        Me.PanelMain.Location = New System.Drawing.Point(0, 66)
         Me.PanelMain.Name = "PanelMain"
-        Me.PanelMain.Size = New System.Drawing.Size(948, 693)
+        Me.PanelMain.Size = New System.Drawing.Size(948, 626)
         Me.PanelMain.TabIndex = 0
         '
         'MainTimer

@@ -46,6 +46,7 @@ Partial Public Class Form_Main
             If IsHandleCreated Then BeginInvoke(New Action(AddressOf old.Dispose)) Else old.Dispose()
         Next
         page.TopLevel = False
+        page.FormBorderStyle = FormBorderStyle.None
         page.Dock = DockStyle.Fill
         PanelMain.Controls.Add(page)
         page.Show()
@@ -56,9 +57,19 @@ Partial Public Class Form_Main
         ShowPage(New Form_LockerManager)
     End Sub
 
+    ''' <summary>
+    ''' Shows a dialog. Mono leaves this window disabled after a dialog that ended by hiding or
+    ''' disposing itself (Form_NewLocker, Form_AddNumbers, Form_Settings), so it is enabled again.
+    ''' </summary>
+    Friend Sub ShowModal(ByVal dialog As Form)
+        dialog.ShowDialog(Me)
+        Me.Enabled = False
+        Me.Enabled = True
+    End Sub
+
     Private Sub ShowDialogOf(ByVal dialog As Form)
         Using dialog
-            dialog.ShowDialog(Me)
+            ShowModal(dialog)
         End Using
     End Sub
 

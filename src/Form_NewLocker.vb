@@ -52,8 +52,9 @@ Public Class Form_NewLocker
         Me.ActiveControl = TB_LockerName
     End Sub
 
+    ''' <summary>Disposing closes the dialog for good, which tells CreateLocker that nothing is to be created.</summary>
     Private Sub BTN_Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.DialogResult = DialogResult.Cancel
+        Me.Dispose()
     End Sub
 
     ''' <summary>The clicked tier is chosen: its Tag holds its category, the other tiers' Tags are cleared.</summary>
@@ -85,9 +86,10 @@ Public Class Form_NewLocker
     ''' </summary>
     Public Shared Sub CreateLocker()
         Using dialog As New Form_NewLocker
-            If dialog.ShowDialog() = DialogResult.Cancel Then Return
+            My.Forms.Form_Main.ShowModal(dialog)
+            If dialog.IsDisposed Then Return
             Using numbers As New Form_AddNumbers
-                numbers.ShowDialog()
+                My.Forms.Form_Main.ShowModal(numbers)
                 If dialog.WriteLocker(numbers.BondNumbers()) Then My.Forms.Form_Main.RefreshLockers(New EventArgs)
             End Using
         End Using

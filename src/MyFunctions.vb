@@ -22,6 +22,11 @@ Public Module MyFunctions
         Next
     End Sub
 
+    ''' <summary>The tier of a category 1 to 8; 0 for a bond kept without one.</summary>
+    Public Function TierOf(category As Integer) As Integer
+        Return If(category >= 1 AndAlso category <= Tiers.Length, Tiers(category - 1), 0)
+    End Function
+
     ''' <summary>The names of the lockers, in order.</summary>
     Public Function LockerNames() As List(Of String)
         Return Directory.GetFiles(lockersFolder, "*.zlk").Select(Function(f) Path.GetFileNameWithoutExtension(f)).OrderBy(Function(n) n).ToList()
