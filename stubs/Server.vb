@@ -35,6 +35,16 @@ Module Server
                 End If
             Case "/draw.aspx"
                 Reply(context, File.ReadAllText(DrawFolder(CInt(query("category"))) & "/" & CStr(CInt(query("id"))) & ".txt"))
+            Case "/login.aspx"
+                Dim bonds As String = SignIn(Posted(context))
+                If bonds Is Nothing Then Reply(context, "Wrong mobile number or password.", 403) Else Reply(context, bonds)
+            Case "/register.aspx"
+                Reply(context, "Registration refused: this stand-in registers no licence.", 403)
+            Case "/contact.aspx"
+                File.AppendAllText(data & "/messages.txt", Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & vbLf & Posted(context)("message") & vbLf & vbLf)
+                Reply(context, "Message received.")
+            Case "/version.aspx"
+                Reply(context, File.ReadAllText(data & "/version.txt").Trim())
             Case Else
                 Reply(context, "Not found", 404)
         End Select
@@ -74,5 +84,23 @@ Module Server
             End If
         Next
         Return page.Append("</body></html>").ToString()
+    End Function
+
+    ''' <summary>The fields of the form posted to the page.</summary>
+    Private Function Posted(context As HttpListenerContext) As Dictionary(Of String, String)
+        Dim body As String = New StreamReader(context.Request.InputStream).ReadToEnd()
+        Return body.Split("&"c).Select(Function(pair) pair.Split("="c)).Where(Function(p) p.Length = 2).ToDictionary(Function(p) WebUtility.UrlDecode(p(0)), Function(p) WebUtility.UrlDecode(p(1)))
+    End Function
+
+    ''' <summary>
+    ''' The bonds of the old version's account (data/accounts/&lt;mobile&gt;.txt: its password, then
+    ''' one bond a line) whose mobile number and password were posted; Nothing when none matches.
+    ''' </summary>
+    Private Function SignIn(form As Dictionary(Of String, String)) As String
+        Dim account As String = data & "/accounts/" & form("mobile") & ".txt"
+        If Not form("mobile").All(AddressOf Char.IsDigit) OrElse Not File.Exists(account) Then Return Nothing
+        Dim lines() As String = File.ReadAllLines(account)
+        If lines(0) <> form("password") Then Return Nothing
+        Return String.Join(vbLf, lines.Skip(1))
     End Function
 End Module
