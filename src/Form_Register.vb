@@ -89,58 +89,92 @@ Public Class Form_Register
 
 #End Region
 
+    ''' <summary>Backspace in an empty key box goes back to the end of the box before it.</summary>
+    Private Sub BackWhenEmpty(ByVal box As TextBox, ByVal e As KeyEventArgs, ByVal previous As TextBox)
+        If e.KeyCode = Keys.Back AndAlso box.TextLength = 0 Then
+            previous.Focus()
+            previous.SelectionStart = previous.TextLength
+        End If
+    End Sub
+
     Private Sub Form_Register_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        ActiveControl = NameBox
     End Sub
 
     Private Sub Key1Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key1Box, e, EmailBox)
     End Sub
 
     Private Sub Key2Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key2Box, e, Key1Box)
     End Sub
 
     Private Sub Key3Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key3Box, e, Key2Box)
     End Sub
 
     Private Sub Key4Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key4Box, e, Key3Box)
     End Sub
 
     Private Sub Key5Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key5Box, e, Key4Box)
     End Sub
 
     Private Sub Key6Box_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        BackWhenEmpty(Key6Box, e, Key5Box)
     End Sub
 
     Private Sub Key1Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Key1Box.TextLength = Key1Box.MaxLength Then Key2Box.Focus()
     End Sub
 
     Private Sub Key2Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Key2Box.TextLength = Key2Box.MaxLength Then Key3Box.Focus()
     End Sub
 
     Private Sub Key3Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Key3Box.TextLength = Key3Box.MaxLength Then Key4Box.Focus()
     End Sub
 
     Private Sub Key4Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Key4Box.TextLength = Key4Box.MaxLength Then Key5Box.Focus()
     End Sub
 
     Private Sub Key5Box_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Key5Box.TextLength = Key5Box.MaxLength Then Key6Box.Focus()
     End Sub
 
     Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
     End Sub
 
     Private Sub NameBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        e.Handled = Not (Char.IsLetter(e.KeyChar) Or e.KeyChar = " "c Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub MobileBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub EmailBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        e.Handled = Char.IsWhiteSpace(e.KeyChar)
     End Sub
 
     Private Sub BackgroundWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' The boxes are read on the form's thread. A refusal throws.
+        Dim registration As Collections.Specialized.NameValueCollection = Invoke(New Func(Of Object)(Function() New Collections.Specialized.NameValueCollection From {{"name", NameBox.Text}, {"mobile", MobileBox.Text}, {"email", EmailBox.Text}, {"key", String.Join("-", Key1Box.Text, Key2Box.Text, Key3Box.Text, Key4Box.Text, Key5Box.Text, Key6Box.Text)}}))
+        Using client As New Net.WebClient
+            e.Result = System.Text.Encoding.UTF8.GetString(client.UploadValues(My.Settings.ServerUrl & "/register.aspx", registration))
+        End Using
     End Sub
 
     Private Sub BackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        ' Only the server's answer is shown: nothing here registers the program, so the trial stays.
+        PictureBox.Visible = False
+        StatusLabel.Text = If(e.Error Is Nothing, CStr(e.Result), "Registration failed: " & e.Error.Message)
+        MessageBox.Show(StatusLabel.Text, "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        RegisterButton.Enabled = True
     End Sub
 
 End Class
