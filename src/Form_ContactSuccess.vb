@@ -9,6 +9,7 @@ Partial Public Class Form_ContactSuccess
     End Sub
 
     Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
     End Sub
 
 End Class

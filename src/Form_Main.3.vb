@@ -151,6 +151,53 @@ Partial Public Class Form_Main
     End Sub
 #End Region
 
+#Region " Contact and software update "
+    ''' <summary>Set by Help > Update software, so that the check then running says its outcome.</summary>
+    Private tellUpdateOutcome As Boolean
+
+    ''' <summary>Sends the user's message to the server, then thanks; an empty message is not sent.</summary>
+    Private Sub ContactToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContactToolStripMenuItem.Click
+        Dim message As String = InputBox("Your message to the Ixtazo Support team:", "Contact")
+        If message.Trim() = "" Then Return
+        Try
+            Using client As New Net.WebClient
+                client.UploadValues(My.Settings.ServerUrl & "/contact.aspx", New Collections.Specialized.NameValueCollection From {{"message", message}})
+            End Using
+        Catch ex As Net.WebException
+            MessageBox.Show("Your message could not be sent: " & ex.Message, "Contact", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
+        ShowDialogOf(New Form_ContactSuccess)
+    End Sub
+
+    Private Sub UpdateSoftwareMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdateSoftwareMenuItem.Click
+        tellUpdateOutcome = True
+        If Not SoftwareUpdateWorker.IsBusy Then SoftwareUpdateWorker.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>The result is the server's latest version, or Nothing when it can't be had.</summary>
+    Private Sub SoftwareUpdateWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SoftwareUpdateWorker.DoWork
+        Dim latest As Version = Nothing
+        Version.TryParse(Trim(MyFunctions.cGetHTML(My.Settings.ServerUrl & "/version.aspx")), latest)
+        e.Result = latest
+    End Sub
+
+    Private Sub SoftwareUpdateWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SoftwareUpdateWorker.RunWorkerCompleted
+        Dim latest As Version = e.Result
+        Dim newer As Boolean = latest IsNot Nothing AndAlso latest > My.Application.Info.Version
+        NewVersionMenuItem.Visible = newer
+        If Not tellUpdateOutcome Then Return
+        tellUpdateOutcome = False
+        If latest Is Nothing Then
+            MessageBox.Show("The latest version could not be checked.", "Update software", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        ElseIf newer Then
+            MessageBox.Show("Version " & latest.ToString() & " is available.", "Update software", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("You have the latest version, " & My.Application.Info.Version.ToString() & ".", "Update software", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+#End Region
+
 #Region " Draws "
     ''' <summary>Clears the downloaded draws and the last-draw marker, then downloads them all again.</summary>
     Private Sub RedownloadDrawDatabaseMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RedownloadDrawDatabaseMenuItem.Click
