@@ -10,6 +10,13 @@ Public Module Helpers
         End Get
     End Property
 
+    ''' <summary>The program's main window, as My.Forms gives it to the program.</summary>
+    Friend ReadOnly Property MainForm As Form_Main
+        Get
+            Return Global.Ixtazo.My.MyProject.Forms.Form_Main
+        End Get
+    End Property
+
     ''' <summary>The data folder of the server stand-in that tests/run started.</summary>
     Public ReadOnly StandInData As String = Environment.GetEnvironmentVariable("IXTAZO_STANDIN_DATA")
 
@@ -43,22 +50,61 @@ Public Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Runs action and closes every modal dialog it opens, but those of the kept types, which close
-    ''' themselves; returns each dialog's type and title.
+    ''' Runs action and hands every modal dialog it opens to answer, once, from the dialog's own
+    ''' events (so that answer may open further dialogs); returns each dialog's type and title.
     ''' </summary>
-    Public Function Dismissing(action As Action, ParamArray kept() As Type) As List(Of String)
+    Public Function Answering(action As Action, answer As Action(Of Form)) As List(Of String)
         Dim seen As New List(Of String)
-        Dim recorded As New HashSet(Of Form)
+        Dim answered As New HashSet(Of Form)
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
-                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
-                                           If recorded.Add(dialog) Then seen.Add(dialog.GetType().Name & ": " & dialog.Text)
-                                           If Not kept.Contains(dialog.GetType()) Then dialog.Close()
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToArray()
+                                           If answered.Add(dialog) Then
+                                               seen.Add(dialog.GetType().Name & ": " & dialog.Text)
+                                               dialog.BeginInvoke(answer, dialog)
+                                           End If
                                        Next
                                    End Sub
             timer.Start()
             action()
         End Using
         Return seen
+    End Function
+
+    ''' <summary>A form's controls and all the controls inside them.</summary>
+    Public Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(AllControls(child))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Answers a file dialog (Mono's) with the file at path.</summary>
+    Public Sub ChooseFile(dialog As Form, path As String)
+        AllControls(dialog).OfType(Of ComboBox).First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+    End Sub
+
+    ''' <summary>Right-clicks the control, as the keyboard's menu key does: its context menu opens.</summary>
+    Public Sub RightClick(target As Control)
+        Dim message As Message = Message.Create(target.Handle, &H7B, target.Handle, New IntPtr(-1))
+        GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {message})
+    End Sub
+
+    ''' <summary>True for a message box (Mono's).</summary>
+    Public Function IsMessageBox(dialog As Form) As Boolean
+        Return dialog.GetType().Name = "MessageBoxForm"
+    End Function
+
+    ''' <summary>
+    ''' Runs action and closes every modal dialog it opens, but those of the kept types, which close
+    ''' themselves; returns each dialog's type and title.
+    ''' </summary>
+    Public Function Dismissing(action As Action, ParamArray kept() As Type) As List(Of String)
+        Return Answering(action, Sub(dialog)
+                                     If Not kept.Contains(dialog.GetType()) Then dialog.Close()
+                                 End Sub)
     End Function
 End Module
