@@ -35,6 +35,8 @@ Module Server
                 End If
             Case "/draw.aspx"
                 Reply(context, File.ReadAllText(DrawFolder(CInt(query("category"))) & "/" & CStr(CInt(query("id"))) & ".txt"))
+            Case "/schedule.aspx"
+                Reply(context, Schedule())
             Case Else
                 Reply(context, "Not found", 404)
         End Select
@@ -74,5 +76,14 @@ Module Server
             End If
         Next
         Return page.Append("</body></html>").ToString()
+    End Function
+
+    ''' <summary>
+    ''' The draw schedule from data/schedule.txt: one draw a line, "name,source,linked from,updated";
+    ''' the file's "#" lines are notes and are not sent.
+    ''' </summary>
+    Private Function Schedule() As String
+        Dim lines As IEnumerable(Of String) = File.ReadAllLines(data & "/schedule.txt").Where(Function(l) Not l.StartsWith("#") AndAlso l.Trim() <> "")
+        Return String.Join(vbLf, lines) & vbLf
     End Function
 End Module
