@@ -45,6 +45,8 @@ Module Server
                 Reply(context, "Message received.")
             Case "/version.aspx"
                 Reply(context, File.ReadAllText(data & "/version.txt").Trim())
+            Case "/schedule.aspx"
+                Reply(context, Schedule())
             Case Else
                 Reply(context, "Not found", 404)
         End Select
@@ -102,5 +104,14 @@ Module Server
         Dim lines() As String = File.ReadAllLines(account)
         If lines(0) <> form("password") Then Return Nothing
         Return String.Join(vbLf, lines.Skip(1))
+    End Function
+
+    ''' <summary>
+    ''' The draw schedule from data/schedule.txt: one draw a line, "name,source,linked from,updated";
+    ''' the file's "#" lines are notes and are not sent.
+    ''' </summary>
+    Private Function Schedule() As String
+        Dim lines As IEnumerable(Of String) = File.ReadAllLines(data & "/schedule.txt").Where(Function(l) Not l.StartsWith("#") AndAlso l.Trim() <> "")
+        Return String.Join(vbLf, lines) & vbLf
     End Function
 End Module
