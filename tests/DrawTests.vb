@@ -95,7 +95,7 @@ Public Class DrawTests
         End Using
         Using details As New Form_NewDrawDetails(New List(Of Draw) From {New Draw(1, 1001)})
             details.Show()
-            Assert.Equal({"339563 First 700000 ", "050631 Third 1000 Family"}, details.DetailsGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+            Assert.Equal({"339563 First 700000 ", "050631 Third 1000 Family"}, RowsOf(details.DetailsGrid))
             Assert.Equal("Draw No.: 1001", details.SecondLabel.Text)
         End Using
     End Sub

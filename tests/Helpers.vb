@@ -93,6 +93,16 @@ Public Module Helpers
         GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {message})
     End Sub
 
+    ''' <summary>The text a message box (Mono's) shows.</summary>
+    Public Function MessageOf(dialog As Form) As String
+        Return CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog))
+    End Function
+
+    ''' <summary>Each row of the grid as its cells' values joined by spaces.</summary>
+    Public Function RowsOf(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToList()
+    End Function
+
     ''' <summary>True for a message box (Mono's).</summary>
     Public Function IsMessageBox(dialog As Form) As Boolean
         Return dialog.GetType().Name = "MessageBoxForm"

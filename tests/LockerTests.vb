@@ -121,7 +121,7 @@ Public Class LockerTests
         File.WriteAllLines(LockerFile("Mixed"), {"111111,1", "222222,8", "333333,0"})
         Using details As New Form_LockerDetails("Mixed")
             details.Show()
-            Assert.Equal({"111111 100 1", "222222 40000 8", "333333 0 0"}, details.BondsGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+            Assert.Equal({"111111 100 1", "222222 40000 8", "333333 0 0"}, RowsOf(details.BondsGrid))
             Assert.Equal({"3", "40100"}, {details.TotalBondsLabel.Text, details.TotalCostLabel.Text})
         End Using
     End Sub
