@@ -51,4 +51,12 @@ Public Class Form_Settings
         Me.Dispose()
 
     End Sub
+
+    ''' <summary>Shows a notification in the style chosen in the box, saved or not.</summary>
+    Private Sub LblPreview_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LblPreview.LinkClicked
+        Dim preview As New Form_Notification With {.Style = CbNotificationStyle.SelectedIndex}
+        preview.TitleLabel.Text = "Preview"
+        preview.MessageTextBox.Text = "New draws will be shown like this."
+        preview.Show()
+    End Sub
 End Class
