@@ -95,7 +95,7 @@ Public Class BackupTests
             Using restore As New Form_Restore
                 ' What choosing the file in the open dialog does.
                 restore.ChooseBackup(zipFile)
-                Assert.Equal({"2 lockers", "2 draws", "(not in backup)"}, {restore.LockersLabel.Text, restore.DrawsLabel.Text, restore.ScheduleValueLabel.Text})
+                Assert.Equal({"2 files", "2 files", "(not in backup)"}, {restore.LockersLabel.Text, restore.DrawsLabel.Text, restore.ScheduleValueLabel.Text})
 
                 Dim done As Boolean = False
                 Dim running As Object() = Nothing
