@@ -65,6 +65,8 @@ Partial Public Class Form_Main
         Me.AnalyticsWorker = New System.ComponentModel.BackgroundWorker()
         Me.SoftwareUpdateWorker = New System.ComponentModel.BackgroundWorker()
         Me.TrayIcon = New System.Windows.Forms.NotifyIcon(Me._components)
+        ' Mono's NotifyIcon(IContainer) leaves the icon out of the container, so Dispose would miss it.
+        Me._components.Add(Me.TrayIcon)
         Me.ContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.ShowMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Separator3 = New System.Windows.Forms.ToolStripSeparator()

@@ -17,6 +17,15 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub AFirstStartThatIsNoDateOrLiesAfterTodayEndsTheTrial()
+        For Each firstStart As String In {"15/11/2026", Date.Today.AddDays(1).ToString("yyyy-MM-dd")}
+            Settings.FirstStart = firstStart
+            Assert.Equal("trialExpired", Registration.CheckTrial())
+            Assert.Equal(firstStart, Settings.FirstStart)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TheStartAsksAboutTheTrialOverTheHomePageAndAnEndedTrialClosesTheProgram()
         CleanData()
         Settings.FirstStart = Date.Today.AddDays(1 - Registration.TrialLength).ToString("yyyy-MM-dd")
