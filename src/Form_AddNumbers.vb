@@ -100,15 +100,16 @@ Public Class Form_AddNumbers
     End Sub
 
     ''' <summary>
-    ''' The bond numbers the entries stand for: the number an entry starts with, if any, and every
-    ''' number of its From-To range (one number when only one end is given), each once.
+    ''' The bond numbers the entries stand for: the numbers an entry starts with, if any (spaces or
+    ''' line breaks part them), and every number of its From-To range (one number when only one end
+    ''' is given), each once.
     ''' </summary>
     Friend Function BondNumbers() As List(Of String)
         Dim numbers As New List(Of String)
         For Each entry As String In userEnteredbondArray
             Dim range As String = entry.Trim().TrimEnd(","c).Trim()
             If range.Contains("(") Then
-                numbers.Add(range.Substring(0, range.IndexOf("(")).Trim())
+                numbers.AddRange(range.Substring(0, range.IndexOf("(")).Split(New Char() {" "c, ChrW(9), ChrW(10), ChrW(13)}, StringSplitOptions.RemoveEmptyEntries))
                 range = range.Substring(range.IndexOf("(") + 1).TrimEnd(")"c)
             End If
             Dim ends() As String = range.Split("-"c)

@@ -112,7 +112,7 @@ Public Class Form_LockerManager
         Dim top As Integer = TitleLabel.Bottom + 6
         For Each lockerName As String In MyFunctions.LockerNames()
             Dim tiers As IEnumerable(Of String) = MyFunctions.ReadBonds(lockerName).Select(Function(bond) "Rs " & CStr(MyFunctions.TierOf(CInt(bond(1))))).Distinct()
-            Controls.Add(New Label With {.Text = String.Join(", ", tiers), .Location = New Point(TitleLabel.Left, top + 5), .AutoSize = True})
+            Controls.Add(New Label With {.Text = String.Join(", ", tiers), .Location = New Point(TitleLabel.Left, top + 5), .Width = HeaderLabel.Left - TitleLabel.Left, .AutoEllipsis = True})
             Controls.Add(New Button With {.Text = lockerName, .Tag = MyFunctions.lockersFolder & "\" & lockerName & ".zlk", .Location = New Point(HeaderLabel.Left, top), .Width = 150, .ContextMenuStrip = LockerContextMenu})
             top += 30
         Next

@@ -50,6 +50,10 @@ Public Class Form_NewLocker
     Private Sub Form_NewLocker_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.Text = "Create new locker"
         Me.ActiveControl = TB_LockerName
+        ' Mono draws TextAboveImage text outside a button that has no Image, so the tiers overlay it on their art.
+        For Each tier As Button In {BTN_100, BTN_200, BTN_750, BTN_1500, BTN_7500, BTN_15000, BTN_25000, BTN_40000}
+            tier.TextImageRelation = TextImageRelation.Overlay
+        Next
     End Sub
 
     ''' <summary>Disposing closes the dialog for good, which tells CreateLocker that nothing is to be created.</summary>

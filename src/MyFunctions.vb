@@ -32,9 +32,9 @@ Public Module MyFunctions
         Return Directory.GetFiles(lockersFolder, "*.zlk").Select(Function(f) Path.GetFileNameWithoutExtension(f)).OrderBy(Function(n) n).ToList()
     End Function
 
-    ''' <summary>A locker's bonds, each {number, category}.</summary>
+    ''' <summary>A locker's bonds, each {number, category}; a line without a category is passed over.</summary>
     Public Function ReadBonds(lockerName As String) As List(Of String())
-        Return File.ReadAllLines(lockersFolder & "\" & lockerName & ".zlk").Where(Function(l) l.Trim() <> "").Select(Function(l) l.Trim().Split(","c)).ToList()
+        Return File.ReadAllLines(lockersFolder & "\" & lockerName & ".zlk").Where(Function(l) l.Trim() <> "").Select(Function(l) l.Trim().Split(","c)).Where(Function(bond) bond.Length > 1 AndAlso bond(1) <> "").ToList()
     End Function
 
     ''' <summary>The name of the locker that holds the bond number in the category, or "" when none does.</summary>

@@ -73,6 +73,28 @@ Public Class LockerTests
     End Sub
 
     <Fact>
+    Public Sub AFileOfOneNumberALineGivesABondEachAndTheHomePagePassesOverALineWithoutCategory()
+        CleanData()
+        Dim list As String = MyFunctions.rootFolder & "/list.txt"
+        File.WriteAllText(list, "123456" & vbLf & "234567" & vbCrLf & "345678" & vbLf)
+        Answering(Sub() Form_NewLocker.CreateLocker(), Sub(dialog)
+                                                           If TypeOf dialog Is Form_AddNumbers Then
+                                                               CType(dialog, Form_AddNumbers).TbFilePath.Text = list
+                                                               CType(dialog, Form_AddNumbers).Button1.PerformClick()
+                                                           Else
+                                                               NewLockerAnswer(dialog, "Family")
+                                                           End If
+                                                       End Sub)
+        Assert.Equal({"123456,2", "234567,2", "345678,2"}, File.ReadAllLines(LockerFile("Family")))
+
+        File.AppendAllLines(LockerFile("Family"), {"456789", "567890,", "678901,8"})
+        Using page As New Form_LockerManager
+            page.Show()
+            Assert.Equal({"Rs 200, Rs 40000", "Family"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FromAndToTakeOnlyDigits()
         Using numbers As New Form_AddNumbers
             Dim letter As New KeyPressEventArgs("a"c)
