@@ -53,7 +53,7 @@ Public Class Form_BondChecker
     ''' Checks the typed numbers (in CategoryId), or the bonds of the lockers in LockerList, against the
     ''' downloaded draws of each category (CategoryId, or all of them when it is 0): every winning
     ''' number a bond holds becomes a ResultRow. The four bars follow the lockers, categories, numbers
-    ''' and draws.
+    ''' and draws. Back cancels the check, which then stops at the next draw.
     ''' </summary>
     Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Dim categories() As Integer = If(CategoryId = 0, Enumerable.Range(1, 8).ToArray(), {CategoryId})
@@ -67,6 +67,9 @@ Public Class Form_BondChecker
                 lockers.Add(New KeyValuePair(Of String, List(Of String()))(lockerName, MyFunctions.ReadBonds(lockerName)))
             Next
         End If
+        ' A report for every draw would flood the window's messages and keep it from taking input (Back
+        ' among it) until the check ends, so the bars move at most every 50 ms.
+        Dim sinceReport As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
         For l As Integer = 0 To lockers.Count - 1
             For c As Integer = 0 To categories.Length - 1
                 Dim category As Integer = categories(c)
@@ -75,20 +78,29 @@ Public Class Form_BondChecker
                 Dim numbers As List(Of String) = lockers(l).Value.Where(Function(bond) bond(1) = CStr(category)).Select(Function(bond) bond(0)).ToList()
                 For n As Integer = 0 To numbers.Count - 1
                     For d As Integer = 0 To draws.Count - 1
+                        If Worker.CancellationPending Then
+                            e.Cancel = True
+                            Return
+                        End If
                         For Each winner As Draw.Winner In draws(d).Winners.Where(Function(w) w.Number = numbers(n))
                             ReportRows.Add(New ResultRow With {.LockerName = lockers(l).Key, .Number = numbers(n), .Draw = draws(d), .Prize = winner.Prize, .PrizeValue = winner.Value})
                         Next
+                        If sinceReport.ElapsedMilliseconds < 50 Then Continue For
                         Worker.ReportProgress(0, New Integer() {Percent(l, lockers.Count), Percent(c, categories.Length), Percent(n, numbers.Count), Percent(d, draws.Count)})
+                        sinceReport.Restart()
                     Next
                 Next
             Next
         Next
     End Sub
 
-    ''' <summary>Shows each match as a row, with the heading and the totals; a report can be made of them.</summary>
+    ''' <summary>Fills the bars and shows each match as a row, with the heading and the totals; a report can be made of them.</summary>
     Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         ' Back may have closed the form while the check ran.
         If IsDisposed Then Return
+        For Each bar As ProgressBar In {LockersProgressBar, CategoriesProgressBar, NumbersProgressBar, DrawProgressBar}
+            bar.Value = bar.Maximum
+        Next
         If e.Error IsNot Nothing Then
             MessageBox.Show("The check stopped: " & e.Error.Message, "Bond check", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -112,6 +124,7 @@ Public Class Form_BondChecker
     End Sub
 
     Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Worker.CancelAsync()
         Me.Close()
     End Sub
 

@@ -58,13 +58,16 @@ Partial Public Class Form_Main
     End Sub
 
     ''' <summary>
-    ''' Shows a dialog. Mono leaves this window disabled after a dialog that ended by hiding or
-    ''' disposing itself (Form_NewLocker, Form_AddNumbers, Form_Settings), so it is enabled again.
+    ''' Shows a dialog. Mono leaves this window and the page in PanelMain disabled after a dialog
+    ''' that ended by hiding or disposing itself (Form_NewLocker, Form_AddNumbers, Form_Settings), so
+    ''' they are enabled again.
     ''' </summary>
     Friend Sub ShowModal(ByVal dialog As Form)
         dialog.ShowDialog(Me)
-        Me.Enabled = False
-        Me.Enabled = True
+        For Each window As Control In PanelMain.Controls.Cast(Of Control).Concat({Me})
+            window.Enabled = False
+            window.Enabled = True
+        Next
     End Sub
 
     Private Sub ShowDialogOf(ByVal dialog As Form)

@@ -58,7 +58,49 @@ Public Class CheckTests
                           "Family 1002 Rs 200 2 098702 098702 First, Rs 1500000",
                           "Family 1010 Rs 200 3 098702 098702 Second, Rs 500000",
                           "Lockers: Family in all categories", "Rs 2001000", "3 bonds matched", "True"}, Outcome(checker))
+            Assert.All({checker.LockersProgressBar, checker.CategoriesProgressBar, checker.NumbersProgressBar, checker.DrawProgressBar}, Sub(bar) Assert.Equal(100, bar.Value))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackStopsARunningCheck()
+        CleanData()
+        For draw As Integer = 1 To 200
+            File.WriteAllLines(MyFunctions.drawsFolder & "/1/" & CStr(draw) & ".txt", {"2026-10-01"}.Concat(Enumerable.Range(0, 50).Select(Function(i) "Third,1000," & CStr(draw * 1000 + i))))
+        Next
+        File.WriteAllLines(MyFunctions.lockersFolder & "/Big.zlk", Enumerable.Range(100000, 2000).Select(Function(n) CStr(n) & ",1"))
+        Dim cancelled As Boolean
+        Using checker As New Form_BondChecker(1, "", New List(Of String) From {"Big"})
+            AddHandler checker.Worker.RunWorkerCompleted, Sub(sender, e) cancelled = e.Cancelled
+            checker.Show()
+            PumpUntil(Function() checker.Worker.IsBusy)
+            Run(checker, "BackButton_Click", checker.BackButton, EventArgs.Empty)
+            PumpUntil(Function() Not checker.Worker.IsBusy)
+        End Using
+        Assert.True(cancelled)
+    End Sub
+
+    <Fact>
+    Public Sub EnterSerialGivesTheQuickCheckPageItsNumbersAndThePageStillTakesClicks()
+        WriteDrawsAndLocker()
+        Settings.FirstStart = Date.Today.ToString("yyyy-MM-dd")
+        Dismissing(Sub()
+                       MainForm.Show()
+                       PumpUntil(Function() Not MainForm.StartupWorker.IsBusy AndAlso Not MainForm.SoftwareUpdateWorker.IsBusy, 3)
+                   End Sub)
+        Try
+            Run(MainForm, "BTN_QuickCheck_Click", MainForm.BTN_QuickCheck, EventArgs.Empty)
+            Dim page As Form_QuickCheck = MainForm.PanelMain.Controls.OfType(Of Form_QuickCheck).Single()
+            Answering(Sub() Run(page, "LblEnterSerial_LinkClicked", page.LblEnterSerial, New LinkLabelLinkClickedEventArgs(Nothing)), Sub(dialog)
+                                                                                                                                     CType(dialog, Form_AddNumbers).TbFrom.Text = "777777"
+                                                                                                                                     CType(dialog, Form_AddNumbers).Button1.PerformClick()
+                                                                                                                                 End Sub)
+            Dim found As New List(Of String)
+            Assert.Equal({"Form_BondChecker: "}, Answering(Sub() page.BtnCheck.PerformClick(), Sub(dialog) found = Outcome(CType(dialog, Form_BondChecker))))
+            Assert.Equal({"1001 Rs 100 1 777777 777777 Third, Rs 1000", "Quick check in Rs 100", "Rs 1000", "1 bonds matched", "True"}, found)
+        Finally
+            MainForm.Hide()
+        End Try
     End Sub
 
     <Fact>
