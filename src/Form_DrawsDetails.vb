@@ -14,7 +14,7 @@ Partial Public Class Form_DrawsDetails
         For category As Integer = 1 To 8
             For Each number As Integer In Draw.List(category)
                 Dim d As New Draw(category, number)
-                DrawsGrid.Rows(DrawsGrid.Rows.Add(CStr(number), "Rs " & CStr(MyFunctions.Tiers(category - 1)) & ", " & d.DrawDate.ToString("yyyy-MM-dd"))).Tag = d
+                DrawsGrid.Rows(DrawsGrid.Rows.Add(CStr(number), "Rs " & CStr(MyFunctions.TierOf(category)) & ", " & d.DrawDate.ToString("yyyy-MM-dd"))).Tag = d
             Next
         Next
         TotalDrawsLabel.Text = CStr(DrawsGrid.Rows.Count)

@@ -239,7 +239,7 @@ Partial Public Class Form_Main
         If newDraws Is Nothing OrElse newDraws.Count = 0 OrElse Not (My.Settings.ShowNotifications AndAlso My.Settings.ShowNewDrawNotification) Then Return
         Dim notification As New Form_Notification
         notification.TitleLabel.Text = "New draws"
-        notification.MessageTextBox.Text = CStr(newDraws.Count) & " new draws:" & vbLf & String.Join(vbLf, newDraws.Select(Function(d) "Draw " & CStr(d.Number) & ", Rs " & CStr(MyFunctions.Tiers(d.Category - 1)) & ", " & d.DrawDate.ToString("yyyy-MM-dd")))
+        notification.MessageTextBox.Text = CStr(newDraws.Count) & " new draws:" & vbLf & String.Join(vbLf, newDraws.Select(Function(d) "Draw " & CStr(d.Number) & ", Rs " & CStr(MyFunctions.TierOf(d.Category)) & ", " & d.DrawDate.ToString("yyyy-MM-dd")))
         notification.Show()
     End Sub
 #End Region

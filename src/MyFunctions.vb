@@ -34,7 +34,7 @@ Public Module MyFunctions
 
     ''' <summary>A locker's bonds, each {number, category}; a line without a category is passed over.</summary>
     Public Function ReadBonds(lockerName As String) As List(Of String())
-        Return File.ReadAllLines(lockersFolder & "\" & lockerName & ".zlk").Where(Function(l) l.Trim() <> "").Select(Function(l) l.Trim().Split(","c)).Where(Function(bond) bond.Length > 1 AndAlso bond(1) <> "").ToList()
+        Return File.ReadAllLines(lockersFolder & "\" & lockerName & ".zlk").Select(Function(l) l.Trim().Split(","c)).Where(Function(bond) bond.Length > 1 AndAlso bond(1) <> "").ToList()
     End Function
 
     ''' <summary>The name of the locker that holds the bond number in the category, or "" when none does.</summary>
