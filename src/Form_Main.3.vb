@@ -92,7 +92,7 @@ Partial Public Class Form_Main
         ShowPage(New Form_ImportFromOldVersion)
     End Sub
 
-    Private Sub LockerOptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LockerOptionsToolStripMenuItem.Click
+    Private Sub LockerOptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LockerOptionsToolStripMenuItem.Click, RefreshToolStripMenuItem.Click
         RefreshLockers(e)
     End Sub
 

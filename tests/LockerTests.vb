@@ -95,6 +95,16 @@ Public Class LockerTests
     End Sub
 
     <Fact>
+    Public Sub ToolsRefreshShowsTheHomePageWithALockerAddedOnDisk()
+        CleanData()
+        Run(MainForm, "BTN_QuickCheck_Click", MainForm, EventArgs.Empty)
+        File.WriteAllLines(LockerFile("Added"), {"111111,2"})
+        MainForm.RefreshToolStripMenuItem.PerformClick()
+        Dim page As Form_LockerManager = MainForm.PanelMain.Controls.OfType(Of Form_LockerManager).Single()
+        Assert.Equal({"Rs 200", "Added"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+    End Sub
+
+    <Fact>
     Public Sub FromAndToTakeOnlyDigits()
         Using numbers As New Form_AddNumbers
             Dim letter As New KeyPressEventArgs("a"c)
