@@ -97,11 +97,20 @@ Public Class LockerTests
     <Fact>
     Public Sub ToolsRefreshShowsTheHomePageWithALockerAddedOnDisk()
         CleanData()
-        Run(MainForm, "BTN_QuickCheck_Click", MainForm, EventArgs.Empty)
-        File.WriteAllLines(LockerFile("Added"), {"111111,2"})
-        MainForm.RefreshToolStripMenuItem.PerformClick()
-        Dim page As Form_LockerManager = MainForm.PanelMain.Controls.OfType(Of Form_LockerManager).Single()
-        Assert.Equal({"Rs 200", "Added"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+        Settings.FirstStart = Date.Today.ToString("yyyy-MM-dd")
+        Dismissing(Sub()
+                       MainForm.Show()
+                       PumpUntil(Function() Not MainForm.StartupWorker.IsBusy AndAlso Not MainForm.SoftwareUpdateWorker.IsBusy, 3)
+                   End Sub)
+        Try
+            Run(MainForm, "BTN_QuickCheck_Click", MainForm.BTN_QuickCheck, EventArgs.Empty)
+            File.WriteAllLines(LockerFile("Added"), {"111111,2"})
+            MainForm.RefreshToolStripMenuItem.PerformClick()
+            Dim page As Form_LockerManager = MainForm.PanelMain.Controls.OfType(Of Form_LockerManager).Single()
+            Assert.Equal({"Rs 200", "Added"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+        Finally
+            MainForm.Hide()
+        End Try
     End Sub
 
     <Fact>
