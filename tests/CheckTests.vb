@@ -83,11 +83,7 @@ Public Class CheckTests
     <Fact>
     Public Sub EnterSerialGivesTheQuickCheckPageItsNumbersAndThePageStillTakesClicks()
         WriteDrawsAndLocker()
-        Settings.FirstStart = Date.Today.ToString("yyyy-MM-dd")
-        Dismissing(Sub()
-                       MainForm.Show()
-                       PumpUntil(Function() Not MainForm.StartupWorker.IsBusy AndAlso Not MainForm.SoftwareUpdateWorker.IsBusy, 3)
-                   End Sub)
+        ShowMainWindow()
         Try
             Run(MainForm, "BTN_QuickCheck_Click", MainForm.BTN_QuickCheck, EventArgs.Empty)
             Dim page As Form_QuickCheck = MainForm.PanelMain.Controls.OfType(Of Form_QuickCheck).Single()

@@ -71,6 +71,15 @@ Public Module Helpers
         Return seen
     End Function
 
+    ''' <summary>Shows the main window on a trial's first day, closes the dialogs its start opens and waits for its start's work.</summary>
+    Public Sub ShowMainWindow()
+        Settings.FirstStart = Date.Today.ToString("yyyy-MM-dd")
+        Dismissing(Sub()
+                       MainForm.Show()
+                       PumpUntil(Function() Not MainForm.StartupWorker.IsBusy AndAlso Not MainForm.SoftwareUpdateWorker.IsBusy, 3)
+                   End Sub)
+    End Sub
+
     ''' <summary>A form's controls and all the controls inside them.</summary>
     Public Function AllControls(parent As Control) As List(Of Control)
         Dim found As New List(Of Control)

@@ -97,11 +97,7 @@ Public Class LockerTests
     <Fact>
     Public Sub ToolsRefreshShowsTheHomePageWithALockerAddedOnDisk()
         CleanData()
-        Settings.FirstStart = Date.Today.ToString("yyyy-MM-dd")
-        Dismissing(Sub()
-                       MainForm.Show()
-                       PumpUntil(Function() Not MainForm.StartupWorker.IsBusy AndAlso Not MainForm.SoftwareUpdateWorker.IsBusy, 3)
-                   End Sub)
+        ShowMainWindow()
         Try
             Run(MainForm, "BTN_QuickCheck_Click", MainForm.BTN_QuickCheck, EventArgs.Empty)
             File.WriteAllLines(LockerFile("Added"), {"111111,2"})
