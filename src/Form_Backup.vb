@@ -79,11 +79,6 @@ Public Class Form_Backup
         If BW.IsBusy Then Return
         If SFD.ShowDialog(Me) <> DialogResult.OK Then Return
         oBackupFile = SFD.FileName
-        StartBackup()
-    End Sub
-
-    ''' <summary>Shows the status and the picture and starts BW on the chosen file (oBackupFile).</summary>
-    Private Sub StartBackup()
         TSL.Text = "Backing up ..."
         TSL.Visible = True
         PB.Visible = True

@@ -23,7 +23,7 @@ Public Class BackupTests
         Return files
     End Function
 
-    ''' <summary>Makes a backup of the sample's lockers and draws through Form_Backup, as a person would after choosing zipFile.</summary>
+    ''' <summary>Makes a backup of the sample's lockers and draws through Form_Backup, as a person would, choosing zipFile in its save dialog.</summary>
     Private Sub BackUpSample(zipFile As String)
         CleanData()
         For Each f As KeyValuePair(Of String, String) In Sample
@@ -36,18 +36,16 @@ Public Class BackupTests
             backup.CB_Schedule.Checked = False
             Assert.Equal("Schedule: left out", backup.LBL_Schedule.Text)
 
-            ' The file the save dialog would give.
-            GetType(Form_Backup).GetField("oBackupFile", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(backup, zipFile)
             Dim done As Boolean = False
             Dim running As Boolean() = Nothing
             AddHandler backup.BW.RunWorkerCompleted, Sub() done = True
-            Dim told As List(Of String) = Dismissing(Sub()
-                                                         Run(backup, "StartBackup")
-                                                         running = {backup.TSL.Visible, backup.PB.Visible, backup.BTN_Backup.Enabled}
-                                                         PumpUntil(Function() done)
-                                                     End Sub)
+            Dim told As List(Of String) = Answering(Sub()
+                                                        backup.BTN_Backup.PerformClick()
+                                                        running = {backup.TSL.Visible, backup.PB.Visible, backup.BTN_Backup.Enabled}
+                                                        PumpUntil(Function() done)
+                                                    End Sub, Sub(dialog) If IsMessageBox(dialog) Then dialog.Close() Else ChooseFile(dialog, zipFile))
             Assert.Equal({True, True, False}, running)
-            Assert.Equal({"MessageBoxForm: Backup"}, told)
+            Assert.Equal({"DialogForm: Save Backup", "MessageBoxForm: Backup"}, told)
             Assert.False(backup.TSL.Visible OrElse backup.PB.Visible)
         End Using
     End Sub
