@@ -31,6 +31,7 @@ Partial Public Class Form_DownloadDraws
 
     Private Sub DrawWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles DrawWorker.ProgressChanged
         DownloadProgress.Value = e.ProgressPercentage
+        If e.UserState IsNot Nothing Then StatusLabel.Text = CStr(e.UserState)
     End Sub
 
     Private Sub DrawWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DrawWorker.RunWorkerCompleted
@@ -48,8 +49,8 @@ Partial Public Class Form_DownloadDraws
             Dim progress As Integer = 0
             For Each locker As Integer In lockers
 
-                'Update UI information
-                StatusLabel.Text = "Checking for update on: " & CStr(locker) & " ..."
+                'Update UI information, on the label's thread
+                DrawWorker.ReportProgress(progress, "Checking for update on: " & CStr(locker) & " ...")
 
                 'Track draws that are already downloaded
                 Dim draws As String = ""

@@ -13,9 +13,13 @@ Public Class DrawTests
     Public Sub UpdateDrawsDownloadsTheDrawsTheFoldersLackAndASecondRunAddsNone()
         CleanData()
         File.WriteAllText(MyFunctions.drawsFolder & "/1/1001.txt", "kept as it was")
+        ' As under a debugger, a control touched from the worker's thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
         Using main As New Form_Main
-            Dim told As List(Of String) = Dismissing(Sub() Run(main, "UpdateDrawsToolStripMenuItem_Click", main, EventArgs.Empty), GetType(Form_DownloadDraws))
-            Assert.Equal({"Form_DownloadDraws: ", "MessageBoxForm: Update draws"}, told)
+            Dim told As New List(Of String)
+            Answering(Sub() Run(main, "UpdateDrawsToolStripMenuItem_Click", main, EventArgs.Empty), Sub(dialog) If IsMessageBox(dialog) Then told.Add(MessageOf(dialog)) : dialog.Close())
+            Control.CheckForIllegalCrossThreadCalls = False
+            Assert.Equal({CStr(OnStandIn().Count - 1) & " new draws downloaded."}, told)
         End Using
         Assert.Equal(OnStandIn(), Downloaded())
         Assert.Equal("kept as it was", File.ReadAllText(MyFunctions.drawsFolder & "/1/1001.txt"))
