@@ -16,8 +16,6 @@ Partial Public Class Form_ImportFromOldVersion
     End Sub
 
     Private Sub Form_ImportFromOldVersion_Load(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The captions and the Register Now link lie over the group box, which the designer adds in front of them.
-        GB.SendToBack()
         ActiveControl = TB_Mobile
     End Sub
 

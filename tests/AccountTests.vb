@@ -15,6 +15,7 @@ Public Class AccountTests
         Dim account() As String = File.ReadAllLines(StandInData & "/accounts/" & SampleMobile & ".txt")
         Using page As New Form_ImportFromOldVersion
             page.Show()
+            Assert.True(page.Controls.GetChildIndex(page.Label1) < page.Controls.GetChildIndex(page.GB), "The mobile caption is behind the group box.")
             page.TB_Mobile.Text = SampleMobile
             page.TB_Passoword.Text = "wrong"
             Assert.Equal({"MessageBoxForm: Import bonds"}, Dismissing(Sub() LogIn(page, "BTN_Login_Click", page.BTN_Login, EventArgs.Empty)))
