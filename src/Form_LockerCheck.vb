@@ -27,8 +27,8 @@ Public Class Form_LockerCheck
             MessageBox.Show(readXMLdata("LOC_Nothing_Selected"), readXMLdata("LOC_Locker_Check"), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return
         End If
-        Dim lockerList As List(Of String) = lockers.Where(Function(l) l IsNot Nothing).ToList()
-        For Each tier As String In categories.Where(Function(c) c IsNot Nothing)
+        Dim lockerList As List(Of String) = lockers.ToList()
+        For Each tier As String In categories
             Using checker As New Form_BondChecker(Array.IndexOf(MyFunctions.Tiers, CInt(tier)) + 1, "", lockerList)
                 checker.ShowDialog()
             End Using
@@ -81,10 +81,9 @@ Public Class Form_LockerCheck
             ' which converts to 0.
             j = LockersGrid.Rows(i).Cells(0).Value
             If j = True Then
-                ' Sized by row index, not by tick count: ticking rows 0 and 2 gives three slots,
-                ' with slot 1 left Nothing.
-                ReDim Preserve x(i)
-                x(i) = LockersGrid.Rows(i).Cells(1).Value
+                ' One slot a ticked row: ticking rows 0 and 2 gives two.
+                ReDim Preserve x(If(x Is Nothing, 0, x.Length))
+                x(x.Length - 1) = LockersGrid.Rows(i).Cells(1).Value
 
             End If
         Next
@@ -92,8 +91,8 @@ Public Class Form_LockerCheck
         For i = 0 To CategoriesGrid.Rows.Count - 1 Step 1
             j = CategoriesGrid.Rows(i).Cells(0).Value
             If j = True Then
-                ReDim Preserve y(i)
-                y(i) = CategoriesGrid.Rows(i).Cells(1).Value
+                ReDim Preserve y(If(y Is Nothing, 0, y.Length))
+                y(y.Length - 1) = CategoriesGrid.Rows(i).Cells(1).Value
             End If
         Next
 
