@@ -37,9 +37,10 @@ Public Class Form_LockerManager
                     ccfilename = MyFunctions.lockersFolder & "\" & D.newLockerName & ".zlk"
                     ' The new file is written before the old one is deleted, so a failed write
                     ' leaves the original locker intact. An existing locker with the new name is
-                    ' overwritten without asking.
+                    ' overwritten without asking. The same name, or on Windows one that differs
+                    ' only in letter case, is the same file, which is kept.
                     My.Computer.FileSystem.WriteAllBytes(ccfilename, My.Computer.FileSystem.ReadAllBytes(C40anme), False)
-                    File.Delete(C40anme)
+                    If String.Compare(ccfilename, C40anme, Environment.OSVersion.Platform = PlatformID.Win32NT) <> 0 Then File.Delete(C40anme)
                     ' Form_Main rebuilds its locker buttons so they point at the current files.
                     My.Forms.Form_Main.RefreshLockers(New EventArgs)
                 End If

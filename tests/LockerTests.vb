@@ -32,18 +32,22 @@ Public Class LockerTests
     End Sub
 
     <Fact>
-    Public Sub AShortNameOrCancellingWritesNoLocker()
+    Public Sub AShortOrTakenNameOrCancellingWritesNoLocker()
         CleanData()
-        Dim told As List(Of String) = Answering(Sub() Form_NewLocker.CreateLocker(), Sub(dialog)
-                                                                                        NewLockerAnswer(dialog, "Abc")
-                                                                                        If TypeOf dialog Is Form_NewLocker Then CType(dialog, Form_NewLocker).BTN_Cancel.PerformClick()
-                                                                                    End Sub)
-        Assert.Equal({"Form_NewLocker: Create new locker", "MessageBoxForm: Invalid Locker Name"}, told)
+        File.WriteAllLines(LockerFile("Family"), {"111111,8"})
+        For Each name As String In {"Abc", "Family"}
+            Dim told As List(Of String) = Answering(Sub() Form_NewLocker.CreateLocker(), Sub(dialog)
+                                                                                            NewLockerAnswer(dialog, name)
+                                                                                            If TypeOf dialog Is Form_NewLocker Then CType(dialog, Form_NewLocker).BTN_Cancel.PerformClick()
+                                                                                        End Sub)
+            Assert.Equal({"Form_NewLocker: Create new locker", "MessageBoxForm: Invalid Locker Name"}, told)
+        Next
 
         Answering(Sub() Form_NewLocker.CreateLocker(), Sub(dialog)
-                                                           If TypeOf dialog Is Form_AddNumbers Then CType(dialog, Form_AddNumbers).Button2.PerformClick() Else NewLockerAnswer(dialog, "Family")
+                                                           If TypeOf dialog Is Form_AddNumbers Then CType(dialog, Form_AddNumbers).Button2.PerformClick() Else NewLockerAnswer(dialog, "Savings")
                                                        End Sub)
-        Assert.Empty(Directory.GetFiles(MyFunctions.lockersFolder))
+        Assert.Equal({"Family.zlk"}, Directory.GetFiles(MyFunctions.lockersFolder).Select(AddressOf Path.GetFileName))
+        Assert.Equal({"111111,8"}, File.ReadAllLines(LockerFile("Family")))
     End Sub
 
     <Fact>
@@ -144,6 +148,11 @@ Public Class LockerTests
         Using page As New Form_LockerManager
             page.Show()
             RightClick(page.Controls.OfType(Of Button).Single(Function(b) b.Text = "Savings"))
+            Answering(Sub() Run(page, "RenameMenuItem_Click", page.RenameMenuItem, EventArgs.Empty), Sub(dialog)
+                                                                                                         CType(dialog, Form_RenameLocker).NameBox.Text = "Savings"
+                                                                                                         CType(dialog, Form_RenameLocker).OkButton.PerformClick()
+                                                                                                     End Sub)
+            Assert.Equal({"100100,2", "222222,8"}, File.ReadAllLines(LockerFile("Savings")))
             Answering(Sub() Run(page, "ExportLockerMenuItem_Click", page.ExportLockerMenuItem, EventArgs.Empty), Sub(dialog) If IsMessageBox(dialog) Then dialog.Close() Else ChooseFile(dialog, exported))
             Answering(Sub() Run(page, "DeleteMenuItem_Click", page.DeleteMenuItem, EventArgs.Empty), Sub(dialog) dialog.DialogResult = DialogResult.Yes)
             Assert.Empty(Directory.GetFiles(MyFunctions.lockersFolder))
