@@ -45,7 +45,7 @@ Partial Class Form_Schedule
         Me.Header2Label.Name = "LBL_Header2"
         Me.Header2Label.Size = New System.Drawing.Size(235, 13)
         Me.Header2Label.TabIndex = 24
-        Me.Header2Label.Text = "Add SIP, SDN, OFAC, & Europe Union Sanctions"
+        Me.Header2Label.Text = "Add SIP, SDN, OFAC, && Europe Union Sanctions"
         '
         'HeaderLabel
         '
