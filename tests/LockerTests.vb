@@ -126,6 +126,14 @@ Public Class LockerTests
         End Using
     End Sub
 
+    ''' <summary>Renames the locker the page's menu was opened on, answering the dialog with the name.</summary>
+    Private Sub RenameTo(page As Form_LockerManager, name As String)
+        Answering(Sub() Run(page, "RenameMenuItem_Click", page.RenameMenuItem, EventArgs.Empty), Sub(dialog)
+                                                                                                     CType(dialog, Form_RenameLocker).NameBox.Text = name
+                                                                                                     CType(dialog, Form_RenameLocker).OkButton.PerformClick()
+                                                                                                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub RenameDeleteExportAndImportLeaveTheLockerFilesExpected()
         CleanData()
@@ -136,10 +144,7 @@ Public Class LockerTests
             RightClick(family)
             Assert.Same(family, page.LockerContextMenu.Tag)
 
-            Answering(Sub() Run(page, "RenameMenuItem_Click", page.RenameMenuItem, EventArgs.Empty), Sub(dialog)
-                                                                                                         CType(dialog, Form_RenameLocker).NameBox.Text = "Savings"
-                                                                                                         CType(dialog, Form_RenameLocker).OkButton.PerformClick()
-                                                                                                     End Sub)
+            RenameTo(page, "Savings")
             Assert.Equal({"Savings.zlk"}, Directory.GetFiles(MyFunctions.lockersFolder).Select(AddressOf Path.GetFileName))
             Assert.Equal({"100100,2", "222222,8"}, File.ReadAllLines(LockerFile("Savings")))
         End Using
@@ -148,10 +153,7 @@ Public Class LockerTests
         Using page As New Form_LockerManager
             page.Show()
             RightClick(page.Controls.OfType(Of Button).Single(Function(b) b.Text = "Savings"))
-            Answering(Sub() Run(page, "RenameMenuItem_Click", page.RenameMenuItem, EventArgs.Empty), Sub(dialog)
-                                                                                                         CType(dialog, Form_RenameLocker).NameBox.Text = "Savings"
-                                                                                                         CType(dialog, Form_RenameLocker).OkButton.PerformClick()
-                                                                                                     End Sub)
+            RenameTo(page, "Savings")
             Assert.Equal({"100100,2", "222222,8"}, File.ReadAllLines(LockerFile("Savings")))
             Answering(Sub() Run(page, "ExportLockerMenuItem_Click", page.ExportLockerMenuItem, EventArgs.Empty), Sub(dialog) If IsMessageBox(dialog) Then dialog.Close() Else ChooseFile(dialog, exported))
             Answering(Sub() Run(page, "DeleteMenuItem_Click", page.DeleteMenuItem, EventArgs.Empty), Sub(dialog) dialog.DialogResult = DialogResult.Yes)
