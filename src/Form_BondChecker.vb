@@ -1,7 +1,7 @@
 Public Class Form_BondChecker
     Private Debug As Boolean = False
     Private CategoryId As Integer
-    Private WinningNumbers As String
+    Private TypedNumbers As String
     Private LockerList As List(Of String)
     Private DrawList As List(Of Integer)
     Private ReportRows As New List(Of ResultRow)
@@ -13,7 +13,7 @@ Public Class Form_BondChecker
 
         ' Add any initialization after the InitializeComponent() call.
         CategoryId = category
-        WinningNumbers = userNumbers
+        TypedNumbers = userNumbers
         LockerList = lockers
         Debug = False
         AddHandler Worker.DoWork, AddressOf Worker_DoWork
@@ -60,7 +60,7 @@ Public Class Form_BondChecker
         ' Each locker's bonds as {number, category}; the typed numbers are one locker without a name.
         Dim lockers As New List(Of KeyValuePair(Of String, List(Of String())))
         If LockerList Is Nothing Then
-            Dim typed() As String = WinningNumbers.Split(New Char() {" "c, ","c, ChrW(9), ChrW(10), ChrW(13)}, StringSplitOptions.RemoveEmptyEntries)
+            Dim typed() As String = TypedNumbers.Split(New Char() {" "c, ","c, ChrW(9), ChrW(10), ChrW(13)}, StringSplitOptions.RemoveEmptyEntries)
             lockers.Add(New KeyValuePair(Of String, List(Of String()))("", typed.Select(Function(n) {n, CStr(CategoryId)}).ToList()))
         Else
             For Each lockerName As String In LockerList

@@ -30,17 +30,17 @@ Public Class Form_LockerManager
             ' not a Button, the cast throws and the Catch reports it.
             Dim cms As ContextMenuStrip = DirectCast(DirectCast(sender, ToolStripMenuItem).GetCurrentParent(), ContextMenuStrip)
             btn = DirectCast(cms.Tag, Button)
-            Using D As New Form_RenameLocker(btn.Text)
-                If D.ShowDialog() = DialogResult.OK Then
-                    Dim ccfilename As String
-                    Dim C40anme As String = CStr(btn.Tag)
-                    ccfilename = MyFunctions.lockersFolder & "\" & D.newLockerName & ".zlk"
+            Using dialog As New Form_RenameLocker(btn.Text)
+                If dialog.ShowDialog() = DialogResult.OK Then
+                    Dim newFile As String
+                    Dim oldFile As String = CStr(btn.Tag)
+                    newFile = MyFunctions.lockersFolder & "\" & dialog.newLockerName & ".zlk"
                     ' The new file is written before the old one is deleted, so a failed write
                     ' leaves the original locker intact. An existing locker with the new name is
                     ' overwritten without asking. The same name, or on Windows one that differs
                     ' only in letter case, is the same file, which is kept.
-                    My.Computer.FileSystem.WriteAllBytes(ccfilename, My.Computer.FileSystem.ReadAllBytes(C40anme), False)
-                    If String.Compare(ccfilename, C40anme, Environment.OSVersion.Platform = PlatformID.Win32NT) <> 0 Then File.Delete(C40anme)
+                    My.Computer.FileSystem.WriteAllBytes(newFile, My.Computer.FileSystem.ReadAllBytes(oldFile), False)
+                    If String.Compare(newFile, oldFile, Environment.OSVersion.Platform = PlatformID.Win32NT) <> 0 Then File.Delete(oldFile)
                     ' Form_Main rebuilds its locker buttons so they point at the current files.
                     My.Forms.Form_Main.RefreshLockers(New EventArgs)
                 End If

@@ -6,13 +6,13 @@ Partial Public Class Form_Main
     ''' early, so the software update check never starts.
     ''' </summary>
     Private Sub OnStartupCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles StartupWorker.RunWorkerCompleted
-        Dim Err As Object = e.Result
-        If Err = "trialExpired" Then
+        Dim trialState As Object = e.Result
+        If trialState = "trialExpired" Then
             MessageBox.Show("Your free trial has ended", "Registeration required", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
             Return
         End If
-        If Err = "trialPeriod" Then
+        If trialState = "trialPeriod" Then
             If MessageBox.Show("You are running a trial period. There are currently " & Registration.trialDays & " days remaining." + vbNewLine + vbNewLine + _
                             "Would you like to reiststration the software now?", "Freetrial period info", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                 Form_Register.ShowDialog()

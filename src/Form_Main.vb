@@ -82,11 +82,7 @@ Partial Public Class Form_Main
     ''' </summary>
     Public isRedownloadingDatabase As Boolean = CBool(My.MySettings.Default("is-redownloading-database"))
     Public isupdateInProgress As Boolean = CBool(My.MySettings.Default("update-in-progress"))
-    ''' <summary>
-    ''' This field takes its value from the "update-progress-report-completed" key, not from a key
-    ''' matching its own name.
-    ''' </summary>
-    Dim _isStartupFlagSet As Boolean = CBool(My.MySettings.Default("update-progress-report-completed"))
+    Dim _isUpdateProgressReportCompleted As Boolean = CBool(My.MySettings.Default("update-progress-report-completed"))
 
     ''' <summary>
     ''' Every WithEvents field stays Nothing until InitializeComponent assigns it. Handlers declared

@@ -1,11 +1,11 @@
 Partial Public Class Form_NewDrawDetails
 
-    Dim win_bonds As List(Of Draw)
+    Dim shownDraws As List(Of Draw)
 
 #Region "Initiator"
     Public Sub New(Optional draws As List(Of Draw) = Nothing)
         InitializeComponent()
-        win_bonds = draws
+        shownDraws = draws
         ' Must follow InitializeComponent, which creates BackButton.
         AddHandler BackButton.Click, AddressOf BackButton_Click
     End Sub
@@ -17,7 +17,7 @@ Partial Public Class Form_NewDrawDetails
 
     ''' <summary>Shows the draws' winning numbers, each with its prize and the locker, if any, that holds it.</summary>
     Private Sub Form_NewDrawDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each d As Draw In win_bonds
+        For Each d As Draw In shownDraws
             SecondLabel.Text = "Draw No.: " & CStr(d.Number)
             ThirdLabel.Text = "Dated " & d.DrawDate.ToString("yyyy-MM-dd")
             FirstLabel.Text = "First prize: Rs " & d.Winners.Where(Function(w) w.Prize = "First").Select(Function(w) CStr(w.Value)).FirstOrDefault()

@@ -13,8 +13,8 @@ Public Class Form_NewLocker
         If TB_LockerName.Text.Length < 4 Then
             validvalue = False
         Else
-            For Each aaa As String In MyFunctions.LockerNames().Concat({checkname})
-                If String.Compare(TB_LockerName.Text, aaa) = 0 Then
+            For Each lockerName As String In MyFunctions.LockerNames().Concat({checkname})
+                If String.Compare(TB_LockerName.Text, lockerName) = 0 Then
                     validvalue = False
                 End If
             Next
