@@ -9,7 +9,7 @@ Public Class Form_LockerCheck
         For Each tier As Integer In MyFunctions.Tiers
             CategoriesGrid.Rows.Add(False, CStr(tier))
         Next
-        AddHandler LockersGrid.CurrentCellDirtyStateChanged, AddressOf DGV_Lockers_CurrentCellDirtyStateChanged
+        AddHandler LockersGrid.CurrentCellDirtyStateChanged, AddressOf LockersGrid_CurrentCellDirtyStateChanged
     End Sub
 
     ''' <summary>The text for key in the language file shipped beside the program.</summary>
@@ -50,7 +50,7 @@ Public Class Form_LockerCheck
 
     End Sub
 
-    Private Sub DGV_Lockers_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LockersGrid.CellEndEdit
+    Private Sub LockersGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LockersGrid.CellEndEdit
         'selecting all the row data when checkbox clicked
         Dim current As String
         If e.RowIndex >= 0 Then
@@ -61,7 +61,7 @@ Public Class Form_LockerCheck
 
     End Sub
 
-    Private Sub DGV_Lockers_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LockersGrid_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         'when checkboxes are click
         If LockersGrid.IsCurrentCellDirty Then
             ' Committing while dirty puts a tick into Value at once instead of when the cell loses
@@ -70,10 +70,9 @@ Public Class Form_LockerCheck
         End If
     End Sub
 
-    Private Sub BTN_Check_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckButton.Click
+    Private Sub CheckButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckButton.Click
         'check for locker selections, pass lists of parameters (lockers & categories) into report query function
         Dim i, j As Integer
-        Dim x(), y() As String
         Dim Locker_List(), Category_List() As String
 
         For i = 0 To LockersGrid.Rows.Count - 1 Step 1
@@ -82,8 +81,8 @@ Public Class Form_LockerCheck
             j = LockersGrid.Rows(i).Cells(0).Value
             If j = True Then
                 ' One slot a ticked row: ticking rows 0 and 2 gives two.
-                ReDim Preserve x(If(x Is Nothing, 0, x.Length))
-                x(x.Length - 1) = LockersGrid.Rows(i).Cells(1).Value
+                ReDim Preserve Locker_List(If(Locker_List Is Nothing, 0, Locker_List.Length))
+                Locker_List(Locker_List.Length - 1) = LockersGrid.Rows(i).Cells(1).Value
 
             End If
         Next
@@ -91,28 +90,25 @@ Public Class Form_LockerCheck
         For i = 0 To CategoriesGrid.Rows.Count - 1 Step 1
             j = CategoriesGrid.Rows(i).Cells(0).Value
             If j = True Then
-                ReDim Preserve y(If(y Is Nothing, 0, y.Length))
-                y(y.Length - 1) = CategoriesGrid.Rows(i).Cells(1).Value
+                ReDim Preserve Category_List(If(Category_List Is Nothing, 0, Category_List.Length))
+                Category_List(Category_List.Length - 1) = CategoriesGrid.Rows(i).Cells(1).Value
             End If
         Next
 
-        ' x stays Nothing only when no row is ticked, so "-1" goes to the report as the
+        ' Locker_List stays Nothing only when no row is ticked, so "-1" goes to the report as the
         ' placeholder.
-        If x Is Nothing Then
-            x = {"-1"}
+        If Locker_List Is Nothing Then
+            Locker_List = {"-1"}
         End If
-        If y Is Nothing Then
-            y = {"-1"}
+        If Category_List Is Nothing Then
+            Category_List = {"-1"}
         End If
-
-        Locker_List = x
-        Category_List = y
 
         Call ReportQuery(Locker_List, Category_List)
 
     End Sub
 
-    Private Sub LBL_SelectAllLocker_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllLockersLink.LinkClicked
+    Private Sub SelectAllLockersLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllLockersLink.LinkClicked
         'When select all (Locker) Clicked
         Dim i As Integer
 
@@ -132,7 +128,7 @@ Public Class Form_LockerCheck
         End If
     End Sub
 
-    Private Sub LBL_SelectAllCategory_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllCategoriesLink.LinkClicked
+    Private Sub SelectAllCategoriesLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SelectAllCategoriesLink.LinkClicked
         'When select all (Category) Clicked
         Dim i As Integer
 

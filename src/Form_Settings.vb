@@ -21,11 +21,11 @@ Public Class Form_Settings
         CbAutoHide.Checked = My.Settings.AutoHideNotifications
 
 
-        BtnSave.Size = New Point(140, 35)
+        BtnSave.Size = New Size(140, 35)
 
     End Sub
 
-    Private Sub BTN_Save_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
+    Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
 
         My.Settings.Load_On_Startup = CbStartup.Checked
         My.Settings.MinimizeToTray = CbMinimizeToTray.Checked

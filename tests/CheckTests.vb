@@ -105,13 +105,13 @@ Public Class CheckTests
         File.WriteAllLines(MyFunctions.lockersFolder & "/Other.zlk", {"555555,2"})
         Using page As New Form_LockerCheck
             page.Show()
-            Assert.Equal({"MessageBoxForm: Locker Check"}, Dismissing(Sub() Run(page, "BTN_Check_Click", page.CheckButton, EventArgs.Empty)))
+            Assert.Equal({"MessageBoxForm: Locker Check"}, Dismissing(Sub() Run(page, "CheckButton_Click", page.CheckButton, EventArgs.Empty)))
 
             page.LockersGrid.Rows(1).Cells(0).Value = True
             page.CategoriesGrid.Rows(0).Cells(0).Value = True
             page.CategoriesGrid.Rows(1).Cells(0).Value = True
             Dim headings As New List(Of String)
-            Answering(Sub() Run(page, "BTN_Check_Click", page.CheckButton, EventArgs.Empty), Sub(dialog) If IsMessageBox(dialog) Then headings.Add(MessageOf(dialog)) : dialog.Close() Else headings.Add(String.Join(" | ", Outcome(CType(dialog, Form_BondChecker)))))
+            Answering(Sub() Run(page, "CheckButton_Click", page.CheckButton, EventArgs.Empty), Sub(dialog) If IsMessageBox(dialog) Then headings.Add(MessageOf(dialog)) : dialog.Close() Else headings.Add(String.Join(" | ", Outcome(CType(dialog, Form_BondChecker)))))
             Assert.Equal({"Lockers: Other in Rs 100 | Rs 0 | 0 bonds matched | False",
                           "Other 1002 Rs 200 1 555555 555555 Third, Rs 1250 | Lockers: Other in Rs 200 | Rs 1250 | 1 bonds matched | True"}, headings)
         End Using

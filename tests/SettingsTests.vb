@@ -8,7 +8,7 @@ Public Class SettingsTests
                 options.CbAutoDrawUpdate.Checked = False
                 options.CbMinimizeToTray.Checked = True
                 options.CbNotificationStyle.SelectedIndex = 1
-                Run(options, "BTN_Save_Click", options.BtnSave, EventArgs.Empty)
+                Run(options, "BtnSave_Click", options.BtnSave, EventArgs.Empty)
                 Assert.True(options.IsDisposed)
             End Using
             Assert.False(MainForm.DrawUpdaterTimer.Enabled)
