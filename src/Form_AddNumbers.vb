@@ -66,9 +66,8 @@ Public Class Form_AddNumbers
             If Not File.Exists(filePath) Then Exit Sub
 
             Using sr As StreamReader = New StreamReader(filePath, System.Text.Encoding.Default)
-                Dim line As StreamReader = sr
                 ' Split on commas only, so pieces keep any surrounding spaces or line breaks.
-                Dim bondNums() As String = line.ReadToEnd().Split(",")
+                Dim bondNums() As String = sr.ReadToEnd().Split(",")
 
                 For Each num As String In bondNums
                     If (num <> "") Then

@@ -20,13 +20,13 @@ Public Class Form_Backup
             ' Using disposes the archive even when Save throws.
             Using zip As New ZipFile
                 If CB_Lockers.Checked Then
-                    Dim e1 As ZipEntry = zip.AddDirectory(MyFunctions.lockersFolder, "Lockers")
+                    zip.AddDirectory(MyFunctions.lockersFolder, "Lockers")
                 End If
                 If CB_Draws.Checked Then
-                    Dim e2 As ZipEntry = zip.AddDirectory(MyFunctions.drawsFolder, "Draws")
+                    zip.AddDirectory(MyFunctions.drawsFolder, "Draws")
                 End If
                 If CB_Schedule.Checked Then
-                    Dim e3 As ZipEntry = zip.AddDirectory(MyFunctions.scheduleFolder, "Appointments")
+                    zip.AddDirectory(MyFunctions.scheduleFolder, "Appointments")
                 End If
 
                 ' oBackupFile must already hold the chosen path before the worker starts.

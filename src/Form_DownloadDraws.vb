@@ -68,13 +68,13 @@ Partial Public Class Form_DownloadDraws
                 Next
 
                 'ask for the draws that are not already downloaded
-                Dim s1 As String = My.Settings.ServerUrl & "/scratchoffs.aspx?id=" & CStr(locker) & "&lastknowndraws=" & draws
-                Dim t As String = MyFunctions.cGetHTML(s1)
-                t = WebUtility.HtmlDecode(t)
+                Dim url As String = My.Settings.ServerUrl & "/scratchoffs.aspx?id=" & CStr(locker) & "&lastknowndraws=" & draws
+                Dim page As String = MyFunctions.cGetHTML(url)
+                page = WebUtility.HtmlDecode(page)
 
                 'look for the links containing the draw information
-                If Not t Is Nothing Then
-                    Dim hrefs As MatchCollection = Regex.Matches(t, "<a href=""(.+?)""", RegexOptions.IgnoreCase)
+                If Not page Is Nothing Then
+                    Dim hrefs As MatchCollection = Regex.Matches(page, "<a href=""(.+?)""", RegexOptions.IgnoreCase)
                     For Each href As Match In hrefs
 
                         Dim m As String = href.Value

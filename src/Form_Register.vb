@@ -63,18 +63,18 @@ Public Class Form_Register
     ''' </summary>
     Private Sub RegisterButton_Click(sender As Object, e As EventArgs) Handles RegisterButton.Click
         If NameBox.Text.Length < 4 Then
-            Dim result As DialogResult = MessageBox.Show("Please enter your name.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Please enter your name.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         ElseIf MobileBox.Text.Length < 4 Or (Mid(MobileBox.Text, 1, 1) = "0") = False Then
             ' Also reached when the number does not start with "0". Mid returns "" for an empty
             ' box, so the non-short-circuit Or cannot throw.
-            Dim result As DialogResult = MessageBox.Show("Please enter a valid mobile number.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Please enter a valid mobile number.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         ElseIf Not Form_Email_Edit.IsValidEmail(EmailBox.Text) Then
-            Dim result As DialogResult = MessageBox.Show("Please enter a valid e-mail address.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Please enter a valid e-mail address.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         ElseIf Not isValidRegistrationKey() Then
-            Dim result As DialogResult = MessageBox.Show("Please enter a valid activation key.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Please enter a valid activation key.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         Else
             PictureBox.Visible = True
