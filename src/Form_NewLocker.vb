@@ -51,7 +51,7 @@ Public Class Form_NewLocker
         Me.Text = "Create new locker"
         Me.ActiveControl = TB_LockerName
         ' Mono draws TextAboveImage text outside a button that has no Image, so the tiers overlay it on their art.
-        For Each tier As Button In {BTN_100, BTN_200, BTN_750, BTN_1500, BTN_7500, BTN_15000, BTN_25000, BTN_40000}
+        For Each tier As Button In TierButtons()
             tier.TextImageRelation = TextImageRelation.Overlay
         Next
     End Sub
@@ -61,9 +61,14 @@ Public Class Form_NewLocker
         Me.Dispose()
     End Sub
 
+    ''' <summary>The tier buttons, categories 1 to 8 in order.</summary>
+    Private Function TierButtons() As Button()
+        Return {BTN_100, BTN_200, BTN_750, BTN_1500, BTN_7500, BTN_15000, BTN_25000, BTN_40000}
+    End Function
+
     ''' <summary>The clicked tier is chosen: its Tag holds its category, the other tiers' Tags are cleared.</summary>
     Private Sub Tier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_100.Click, BTN_200.Click, BTN_750.Click, BTN_1500.Click, BTN_7500.Click, BTN_15000.Click, BTN_25000.Click, BTN_40000.Click
-        For Each tier As Button In {BTN_100, BTN_200, BTN_750, BTN_1500, BTN_7500, BTN_15000, BTN_25000, BTN_40000}
+        For Each tier As Button In TierButtons()
             tier.Tag = If(tier Is sender, CStr(Array.IndexOf(MyFunctions.Tiers, CInt(tier.Text)) + 1), "")
             tier.BackColor = If(tier Is sender, Color.LightSkyBlue, SystemColors.Control)
         Next

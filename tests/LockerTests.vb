@@ -94,7 +94,7 @@ Public Class LockerTests
         File.AppendAllLines(LockerFile("Family"), {"456789", "567890,", "678901,8"})
         Using page As New Form_LockerManager
             page.Show()
-            Assert.Equal({"Rs 200, Rs 40000", "Family"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+            Assert.Equal({"Rs 200, Rs 40000", "Family"}, Listed(page))
         End Using
     End Sub
 
@@ -107,7 +107,7 @@ Public Class LockerTests
             File.WriteAllLines(LockerFile("Added"), {"111111,2"})
             MainForm.RefreshToolStripMenuItem.PerformClick()
             Dim page As Form_LockerManager = MainForm.PanelMain.Controls.OfType(Of Form_LockerManager).Single()
-            Assert.Equal({"Rs 200", "Added"}, page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text))
+            Assert.Equal({"Rs 200", "Added"}, Listed(page))
         Finally
             MainForm.Hide()
         End Try
@@ -125,6 +125,11 @@ Public Class LockerTests
             Assert.Equal({True, False, False}, {letter.Handled, digit.Handled, backspace.Handled})
         End Using
     End Sub
+
+    ''' <summary>The texts of the home page's locker rows: each locker's tiers, then its button.</summary>
+    Private Function Listed(page As Form_LockerManager) As IEnumerable(Of String)
+        Return page.Controls.Cast(Of Control).Where(Function(c) c.Top > page.TitleLabel.Bottom AndAlso c.Top < page.FooterLabel.Top).Select(Function(c) c.Text)
+    End Function
 
     ''' <summary>Renames the locker the page's menu was opened on, answering the dialog with the name.</summary>
     Private Sub RenameTo(page As Form_LockerManager, name As String)
